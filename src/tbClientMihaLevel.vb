@@ -416,14 +416,10 @@ Public NotInheritable Class tbClientMihaLevel
             ' shared constructor runs once per type, so every instance shares these three
             ' callbacks.
             __tbClientMihaLevelEntry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of tbClientMihaLevel, tbClientMihaLevel.DetailsClass).Entry(AddressOf __tbClientMihaLevel_CreateNew, AddressOf __tbClientMihaLevel_Created, AddressOf __tbClientMihaLevel_AllowSaveWithErrors)
-            ' The empty With block reads PropertySetProperties.Id. Any read of a shared field
-            ' makes PropertySetProperties run its shared initializers. That means every
-            ' property entry exists before the first instance is built. Keep the read even
-            ' though the block does nothing else.
-            With PropertySetProperties
-                With .Id
-                End With
-            End With
+            ' Reading PropertySetProperties.Id makes PropertySetProperties run its shared
+            ' initializers. That means every property entry exists before the first instance is
+            ' built. Keep the read even though the local is never used.
+            Dim initializer As Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of tbClientMihaLevel, tbClientMihaLevel.DetailsClass, Integer).Entry = PropertySetProperties.Id
         End Sub
         
         #Region "Overrides"

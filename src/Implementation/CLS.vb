@@ -28,9 +28,9 @@ Public Class ScheduleDataServiceImplementation
         End If
     End Function
 
-    Protected Overrides Function CreateObjectContext() As LightSwitchApplication.ScheduleData
+    Protected Overrides Function CreateObjectContext() As ScheduleData
         Dim assemblyName As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().Name
-        Return New LightSwitchApplication.ScheduleData(MyBase.GetEntityConnectionString("ScheduleData", ("res://" & (assemblyName & ("/ScheduleData.csdl|res://" & (assemblyName & ("/ScheduleData.ssdl|res://" & (assemblyName & "/ScheduleData.msl")))))), "System.Data.SqlClient", True))
+        Return New ScheduleData(MyBase.GetEntityConnectionString("ScheduleData", ("res://" & (assemblyName & ("/ScheduleData.csdl|res://" & (assemblyName & ("/ScheduleData.ssdl|res://" & (assemblyName & "/ScheduleData.msl")))))), "System.Data.SqlClient", True))
     End Function
 
     Protected Overrides Function CreateEntityImplementation(Of T As Class)() As Microsoft.LightSwitch.Internal.IEntityImplementation
@@ -117,20 +117,20 @@ Public Class __DataServiceFactory
 
     Protected Overrides Function CreateDataService(dataServiceType As Global.System.Type) As Global.Microsoft.LightSwitch.IDataService
         ' Only these two services are built here; other types fall through to the base.
-        If dataServiceType.Equals(GetType(Global.LightSwitchApplication.ApplicationDataService)) Then
-            Return New Global.LightSwitchApplication.ApplicationDataService()
-        ElseIf dataServiceType.Equals(GetType(Global.LightSwitchApplication.ScheduleDataService)) Then
-            Return New Global.LightSwitchApplication.ScheduleDataService()
+        If dataServiceType.Equals(GetType(Global.LightSwitchApplication.Implementation.ApplicationDataDataService)) Then
+            Return New Global.LightSwitchApplication.Implementation.ApplicationDataDataService()
+        ElseIf dataServiceType.Equals(GetType(Global.LightSwitchApplication.Implementation.ScheduleDataDataService)) Then
+            Return New Global.LightSwitchApplication.Implementation.ScheduleDataDataService()
         End If
         Return MyBase.CreateDataService(dataServiceType)
     End Function
 
     Protected Overrides Function CreateDataServiceImplementation(Of TDataService As Class)(dataService As TDataService) As Global.Microsoft.LightSwitch.Internal.IDataServiceImplementation
-        If GetType(TDataService).Equals(GetType(Global.LightSwitchApplication.ApplicationDataService)) Then
+        If GetType(TDataService).Equals(GetType(Global.LightSwitchApplication.Implementation.ApplicationDataDataService)) Then
             ' Going through CObj lets the generic argument be cast to IDataService. DirectCast
             ' throws InvalidCastException if it does not implement it.
             Return New Global.LightSwitchApplication.Implementation.ApplicationDataServiceImplementation(DirectCast(CObj(dataService), Global.Microsoft.LightSwitch.IDataService))
-        ElseIf GetType(TDataService).Equals(GetType(Global.LightSwitchApplication.ScheduleDataService)) Then
+        ElseIf GetType(TDataService).Equals(GetType(Global.LightSwitchApplication.Implementation.ScheduleDataDataService)) Then
             Return New Global.LightSwitchApplication.Implementation.ScheduleDataServiceImplementation(DirectCast(CObj(dataService), Global.Microsoft.LightSwitch.IDataService))
         End If
         Return MyBase.CreateDataServiceImplementation(dataService)

@@ -5,11 +5,11 @@ Namespace Implementation
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "14.0.0.0"),  _
      System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="LightSwitchApplication", Name:="tbFitnessEvaluation"),  _
+     System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="LightSwitchApplication", Name:="tbFitnessEvaluation"),  _
      System.Runtime.Serialization.DataContractAttribute(IsReference:=true),  _
      System.SerializableAttribute()>  _
     Partial Public Class tbFitnessEvaluation
-        Inherits System.Data.Objects.DataClasses.EntityObject
+        Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
         Implements LightSwitchApplication.tbFitnessEvaluation.DetailsClass.IImplementation, Microsoft.LightSwitch.Internal.ICreatedModifiedPropertiesImplementation
         
         Private _Id As Integer
@@ -62,7 +62,7 @@ Namespace Implementation
         
         Private _RowVersion() As Byte
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property Id() As Integer
             Get
@@ -77,7 +77,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property EvaluationDate() As Date
             Get
@@ -90,7 +90,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property Chest() As Nullable(Of Short)
             Get
@@ -103,7 +103,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property Waist() As Nullable(Of Short)
             Get
@@ -116,7 +116,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property Abdomen() As Nullable(Of Short)
             Get
@@ -129,7 +129,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property Hip() As Nullable(Of Short)
             Get
@@ -142,7 +142,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property RightArmRelaxed() As Nullable(Of Short)
             Get
@@ -155,7 +155,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property RightArmContracted() As Nullable(Of Short)
             Get
@@ -168,7 +168,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property LeftArmRelaxed() As Nullable(Of Short)
             Get
@@ -181,7 +181,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property LeftArmContracted() As Nullable(Of Short)
             Get
@@ -194,7 +194,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property RightThighRelaxed() As Nullable(Of Short)
             Get
@@ -207,7 +207,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property RightThighContracted() As Nullable(Of Short)
             Get
@@ -220,7 +220,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property LeftThighRelaxed() As Nullable(Of Short)
             Get
@@ -233,7 +233,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property LeftThighContracted() As Nullable(Of Short)
             Get
@@ -246,7 +246,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property Weight() As Nullable(Of Short)
             Get
@@ -259,7 +259,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property FatMassWeight() As Nullable(Of Short)
             Get
@@ -272,7 +272,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property FatMassPercentage() As Nullable(Of Short)
             Get
@@ -285,7 +285,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property LeanMuscleMassWeight() As Nullable(Of Short)
             Get
@@ -298,7 +298,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property LeanMuscleMassPercentage() As Nullable(Of Short)
             Get
@@ -311,7 +311,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property tbClientItem_tbFitnessEvaluation() As Nullable(Of Integer)
             Get
@@ -330,7 +330,7 @@ Namespace Implementation
             End If
         End Sub
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property CreatedBy() As String
             Get
@@ -343,7 +343,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property Created() As Nullable(Of System.DateTimeOffset)
             Get
@@ -356,7 +356,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property ModifiedBy() As String
             Get
@@ -369,7 +369,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property Modified() As Nullable(Of System.DateTimeOffset)
             Get
@@ -382,11 +382,11 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property RowVersion() As Byte()
             Get
-                Return System.Data.Objects.DataClasses.StructuralObject.GetValidValue(Me._RowVersion)
+                Return System.Data.Entity.Core.Objects.DataClasses.StructuralObject.GetValidValue(Me._RowVersion)
             End Get
             Set
                 Me.ReportPropertyChanging("RowVersion")
@@ -395,28 +395,28 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("LightSwitchApplication", "tbClientItem_tbFitnessEvaluation", "tbClientItem"),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("LightSwitchApplication", "tbClientItem_tbFitnessEvaluation", "tbClientItem"),  _
          System.Xml.Serialization.XmlIgnoreAttribute(),  _
          System.Xml.Serialization.SoapIgnoreAttribute(),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property tbClientItem() As LightSwitchApplication.Implementation.tbClientItem
             Get
-                Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbClientItem)("LightSwitchApplication.tbClientItem_tbFitnessEvaluation", "tbClientItem").Value
+                Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbClientItem)("LightSwitchApplication.tbClientItem_tbFitnessEvaluation", "tbClientItem").Value
             End Get
             Set
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbClientItem)("LightSwitchApplication.tbClientItem_tbFitnessEvaluation", "tbClientItem").Value = value
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbClientItem)("LightSwitchApplication.tbClientItem_tbFitnessEvaluation", "tbClientItem").Value = value
             End Set
         End Property
         
         <System.ComponentModel.BrowsableAttribute(false),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property tbClientItemReference() As System.Data.Objects.DataClasses.EntityReference(Of LightSwitchApplication.Implementation.tbClientItem)
+        Public Property tbClientItemReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of LightSwitchApplication.Implementation.tbClientItem)
             Get
-                Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbClientItem)("LightSwitchApplication.tbClientItem_tbFitnessEvaluation", "tbClientItem")
+                Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbClientItem)("LightSwitchApplication.tbClientItem_tbFitnessEvaluation", "tbClientItem")
             End Get
             Set
                 If (Not (value) Is Nothing) Then
-                    CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of LightSwitchApplication.Implementation.tbClientItem)("LightSwitchApplication.tbClientItem_tbFitnessEvaluation", "tbClientItem", value)
+                    CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of LightSwitchApplication.Implementation.tbClientItem)("LightSwitchApplication.tbClientItem_tbFitnessEvaluation", "tbClientItem", value)
                 End If
             End Set
         End Property
@@ -703,11 +703,11 @@ Namespace Implementation
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "14.0.0.0"),  _
      System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="LightSwitchApplication", Name:="tbMediaChannel"),  _
+     System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="LightSwitchApplication", Name:="tbMediaChannel"),  _
      System.Runtime.Serialization.DataContractAttribute(IsReference:=true),  _
      System.SerializableAttribute()>  _
     Partial Public Class tbMediaChannel
-        Inherits System.Data.Objects.DataClasses.EntityObject
+        Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
         Implements LightSwitchApplication.tbMediaChannel.DetailsClass.IImplementation, Microsoft.LightSwitch.Internal.ICreatedModifiedPropertiesImplementation
         
         Private _Id As Integer
@@ -724,7 +724,7 @@ Namespace Implementation
         
         Private _RowVersion() As Byte
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property Id() As Integer
             Get
@@ -739,7 +739,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property MediaChannel() As String
             Get
@@ -752,7 +752,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property CreatedBy() As String
             Get
@@ -765,7 +765,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property Created() As Nullable(Of System.DateTimeOffset)
             Get
@@ -778,7 +778,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property ModifiedBy() As String
             Get
@@ -791,7 +791,7 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property Modified() As Nullable(Of System.DateTimeOffset)
             Get
@@ -804,11 +804,11 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property RowVersion() As Byte()
             Get
-                Return System.Data.Objects.DataClasses.StructuralObject.GetValidValue(Me._RowVersion)
+                Return System.Data.Entity.Core.Objects.DataClasses.StructuralObject.GetValidValue(Me._RowVersion)
             End Get
             Set
                 Me.ReportPropertyChanging("RowVersion")
@@ -817,17 +817,17 @@ Namespace Implementation
             End Set
         End Property
         
-        <System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("LightSwitchApplication", "tbClientItem_tbMediaChannel", "tbClientItem"),  _
+        <System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("LightSwitchApplication", "tbClientItem_tbMediaChannel", "tbClientItem"),  _
          System.Xml.Serialization.XmlIgnoreAttribute(),  _
          System.Xml.Serialization.SoapIgnoreAttribute(),  _
          System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property tbClient() As System.Data.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbClientItem)
+        Public Property tbClient() As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbClientItem)
             Get
-                Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of LightSwitchApplication.Implementation.tbClientItem)("LightSwitchApplication.tbClientItem_tbMediaChannel", "tbClientItem")
+                Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of LightSwitchApplication.Implementation.tbClientItem)("LightSwitchApplication.tbClientItem_tbMediaChannel", "tbClientItem")
             End Get
             Set
                 If (Not (value) Is Nothing) Then
-                    CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of LightSwitchApplication.Implementation.tbClientItem)("LightSwitchApplication.tbClientItem_tbMediaChannel", "tbClientItem", value)
+                    CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of LightSwitchApplication.Implementation.tbClientItem)("LightSwitchApplication.tbClientItem_tbMediaChannel", "tbClientItem", value)
                 End If
             End Set
         End Property

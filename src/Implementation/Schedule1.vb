@@ -13,9 +13,9 @@ Namespace Implementation
      Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true),
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "14.0.0.0"),
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
-    Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="LightSwitchApplication", Name:="Schedule1")>
+    Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="LightSwitchApplication", Name:="Schedule1")>
     Public Class Schedule1
-        Inherits Global.System.Data.Objects.DataClasses.EntityObject
+        Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
         Implements Global.LightSwitchApplication.Schedule1.DetailsClass.IImplementation
         Implements Global.Microsoft.LightSwitch.Internal.IAstoriaEntityImplementation
 
@@ -24,7 +24,7 @@ Namespace Implementation
         ''' <summary>
         ''' There are no comments for Property Id in the schema.
         ''' </summary>
-        <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),
+        <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),
            Global.System.Runtime.Serialization.DataMemberAttribute()>
                 Public Property Id() As Integer
                     Get
@@ -52,7 +52,7 @@ Namespace Implementation
         ''' <summary>
         ''' There are no comments for Property subject in the schema.
         ''' </summary>
-        <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),
+        <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),
            Global.System.Runtime.Serialization.DataMemberAttribute()>
                 Public Property subject() As String
                     Get
@@ -70,7 +70,7 @@ Namespace Implementation
         ''' <summary>
         ''' There are no comments for Property startTime in the schema.
         ''' </summary>
-        <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),
+        <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),
            Global.System.Runtime.Serialization.DataMemberAttribute()>
                 Public Property startTime() As Date
                     Get
@@ -89,7 +89,7 @@ Namespace Implementation
         ''' <summary>
         ''' There are no comments for Property endTime in the schema.
         ''' </summary>
-        <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),
+        <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),
            Global.System.Runtime.Serialization.DataMemberAttribute()>
                 Public Property endTime() As Date
                     Get
@@ -106,7 +106,7 @@ Namespace Implementation
         ''' <summary>
         ''' There are no comments for Property allDay in the schema.
         ''' </summary>
-        <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),
+        <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),
            Global.System.Runtime.Serialization.DataMemberAttribute()>
                 Public Property allDay() As Global.System.Nullable(Of Boolean)
                     Get
@@ -124,7 +124,7 @@ Namespace Implementation
         ''' <summary>
         ''' There are no comments for Property recurrence in the schema.
         ''' </summary>
-        <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),
+        <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),
         Global.System.Runtime.Serialization.DataMemberAttribute()>
         Public Property recurrence() As Global.System.Nullable(Of Boolean)
             Get
@@ -143,7 +143,7 @@ Namespace Implementation
         ''' <summary>
         ''' There are no comments for Property recurrenceRule in the schema.
         ''' </summary>
-        <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),
+        <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),
         Global.System.Runtime.Serialization.DataMemberAttribute()>
         Public Property recurrenceRule() As String
             Get
@@ -160,7 +160,7 @@ Namespace Implementation
         ''' <summary>
         ''' There are no comments for Property CreatedBy in the schema.
         ''' </summary>
-        <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),
+        <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),
            Global.System.Runtime.Serialization.DataMemberAttribute()>
                 Public Property CreatedBy() As String
                     Get
@@ -177,7 +177,7 @@ Namespace Implementation
         ''' <summary>
         ''' There are no comments for Property Created in the schema.
         ''' </summary>
-        <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),
+        <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),
            Global.System.Runtime.Serialization.DataMemberAttribute()>
                 Public Property Created() As Global.System.Nullable(Of Global.System.DateTimeOffset)
                     Get
@@ -194,7 +194,7 @@ Namespace Implementation
         ''' <summary>
         ''' There are no comments for Property ModifiedBy in the schema.
         ''' </summary>
-        <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),
+        <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),
            Global.System.Runtime.Serialization.DataMemberAttribute()>
                 Public Property ModifiedBy() As String
                     Get
@@ -211,7 +211,7 @@ Namespace Implementation
         ''' <summary>
         ''' There are no comments for Property Modified in the schema.
         ''' </summary>
-        <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),
+        <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),
            Global.System.Runtime.Serialization.DataMemberAttribute()>
                 Public Property Modified() As Global.System.Nullable(Of Global.System.DateTimeOffset)
                     Get
@@ -228,13 +228,13 @@ Namespace Implementation
         ''' <summary>
         ''' There are no comments for Property RowVersion in the schema.
         ''' </summary>
-        <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),
+        <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),
            Global.System.Runtime.Serialization.DataMemberAttribute()>
                 Public Property RowVersion() As Byte()
                     Get
                         ' GetValidValue returns a copy of the array, so editing the result does
                         ' not change the stored row version.
-                        Return Global.System.Data.Objects.DataClasses.StructuralObject.GetValidValue(_RowVersion)
+                        Return Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.GetValidValue(_RowVersion)
                     End Get
                     Set
                         ReportPropertyChanging("RowVersion")

@@ -3,12 +3,12 @@ Namespace Implementation
     ''' Object context of the ScheduleData data source.
     ''' </summary>
     Public Class ScheduleData
-        Inherits Global.System.Data.Objects.ObjectContext
+        Inherits Global.System.Data.Entity.Core.Objects.ObjectContext
 
         ''' <summary>
         ''' Created on the first read of Schedules and reused afterwards.
         ''' </summary>
-        Private _Schedules As Global.System.Data.Objects.ObjectSet(Of Schedule1)
+        Private _Schedules As Global.System.Data.Entity.Core.Objects.ObjectSet(Of Schedule1)
 
         Public Sub New()
             ' "name=ScheduleData" reads the connection string named ScheduleData from
@@ -20,11 +20,11 @@ Namespace Implementation
             MyBase.New(connectionString, "ScheduleData")
         End Sub
 
-        Public Sub New(ByVal connection As Global.System.Data.EntityClient.EntityConnection)
+        Public Sub New(ByVal connection As Global.System.Data.Entity.Core.EntityClient.EntityConnection)
             MyBase.New(connection, "ScheduleData")
         End Sub
 
-        Public ReadOnly Property Schedules() As Global.System.Data.Objects.ObjectSet(Of Schedule1)
+        Public ReadOnly Property Schedules() As Global.System.Data.Entity.Core.Objects.ObjectSet(Of Schedule1)
             Get
                 If _Schedules Is Nothing Then
                     ' "Schedules" must match the model's entity set name and the name

@@ -9,12 +9,12 @@ Namespace Implementation
     ''' entities that point back to this client are then written once instead of recursing.
     ''' </summary>
     <System.Serializable()>
-    <System.Data.Objects.DataClasses.EdmEntityType(NamespaceName:="LightSwitchApplication", Name:="tbClientItem")>
+    <System.Data.Entity.Core.Objects.DataClasses.EdmEntityType(NamespaceName:="LightSwitchApplication", Name:="tbClientItem")>
     <System.Runtime.Serialization.DataContract(IsReference:=True)>
     <System.CodeDom.Compiler.GeneratedCode("Microsoft.LightSwitch.BuildTasks.CodeGen", "14.0.0.0")>
     <System.Diagnostics.DebuggerNonUserCode()>
     Public Class tbClientItem
-        Inherits System.Data.Objects.DataClasses.EntityObject
+        Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
         Implements LightSwitchApplication.tbClientItem.DetailsClass.IImplementation, Microsoft.LightSwitch.Internal.ICreatedModifiedPropertiesImplementation
 
 #Region "LightSwitch Generated Code DO NOT MODIFY"
@@ -116,7 +116,7 @@ Namespace Implementation
 
 #Region "Scalar properties"
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=True, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=True, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property Id As Integer
             Get
@@ -138,7 +138,7 @@ Namespace Implementation
         ''' <summary>
         ''' IsNullable:=False is model metadata only; this setter itself accepts Nothing.
         ''' </summary>
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property Name As String
             Get
@@ -153,7 +153,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property Sex As String
             Get
@@ -166,7 +166,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property BirthDate As System.DateTime
             Get
@@ -179,7 +179,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property Height As Short
             Get
@@ -192,7 +192,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property EmailAddress As String
             Get
@@ -205,7 +205,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property PhoneNumber1 As String
             Get
@@ -221,7 +221,7 @@ Namespace Implementation
         ''' <summary>
         ''' Optional, unlike PhoneNumber1.
         ''' </summary>
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
         <System.Runtime.Serialization.DataMember()>
         Public Property PhoneNumber2 As String
             Get
@@ -234,7 +234,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property JobOrPosition As String
             Get
@@ -247,7 +247,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
         <System.Runtime.Serialization.DataMember()>
         Public Property Address As String
             Get
@@ -260,7 +260,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property City As String
             Get
@@ -273,7 +273,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
         <System.Runtime.Serialization.DataMember()>
         Public Property BINumber As String
             Get
@@ -286,7 +286,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
         <System.Runtime.Serialization.DataMember()>
         Public Property TaxNumber As String
             Get
@@ -299,7 +299,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property ExperienceDate As System.DateTime
             Get
@@ -312,7 +312,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property HasSubscribed As String
             Get
@@ -325,7 +325,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property tbClientItem_tbMediaChannel As Integer
             Get
@@ -350,7 +350,7 @@ Namespace Implementation
             If __host IsNot Nothing Then __host.RaisePropertyChanged("tbMediaChannel")
         End Sub
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property UnderwareSize As String
             Get
@@ -363,7 +363,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property VestSize As String
             Get
@@ -376,7 +376,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
         <System.Runtime.Serialization.DataMember()>
         Public Property ElectrodeGluteoSize As String
             Get
@@ -389,7 +389,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
         <System.Runtime.Serialization.DataMember()>
         Public Property ElectrodeLegsSize As String
             Get
@@ -402,7 +402,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
         <System.Runtime.Serialization.DataMember()>
         Public Property ElectrodeArmsSize As String
             Get
@@ -415,7 +415,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
         <System.Runtime.Serialization.DataMember()>
         Public Property Observations As String
             Get
@@ -428,7 +428,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
         <System.Runtime.Serialization.DataMember()>
         Public Property tbClientItem_tbSaleService As System.Nullable(Of Integer)
             Get
@@ -452,7 +452,7 @@ Namespace Implementation
             If __host IsNot Nothing Then __host.RaisePropertyChanged("PreferredService")
         End Sub
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
         <System.Runtime.Serialization.DataMember()>
         Public Property CreatedBy As String
             Get
@@ -465,7 +465,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
         <System.Runtime.Serialization.DataMember()>
         Public Property Created As System.Nullable(Of System.DateTimeOffset)
             Get
@@ -478,7 +478,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
         <System.Runtime.Serialization.DataMember()>
         Public Property ModifiedBy As String
             Get
@@ -491,7 +491,7 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=True)>
         <System.Runtime.Serialization.DataMember()>
         Public Property Modified As System.Nullable(Of System.DateTimeOffset)
             Get
@@ -504,13 +504,13 @@ Namespace Implementation
             End Set
         End Property
 
-        <System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty:=False, IsNullable:=False)>
         <System.Runtime.Serialization.DataMember()>
         Public Property RowVersion As Byte()
             Get
                 ' Reads pass through StructuralObject.GetValidValue, but the setter stores the
                 ' array reference as given. Get and set do not take the same path.
-                Return System.Data.Objects.DataClasses.StructuralObject.GetValidValue(_RowVersion)
+                Return System.Data.Entity.Core.Objects.DataClasses.StructuralObject.GetValidValue(_RowVersion)
             End Get
             Set(value As Byte())
                 ReportPropertyChanging("RowVersion")
@@ -530,16 +530,16 @@ Namespace Implementation
         <System.Xml.Serialization.XmlIgnore()>
         <System.Xml.Serialization.SoapIgnore()>
         <System.Runtime.Serialization.DataMember()>
-        <System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("LightSwitchApplication", "tbClientItem_tbMediaChannel", "tbMediaChannel")>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("LightSwitchApplication", "tbClientItem_tbMediaChannel", "tbMediaChannel")>
         Public Property tbMediaChannel As LightSwitchApplication.Implementation.tbMediaChannel
             Get
                 ' The relationship is looked up by its namespace-qualified name plus the target
                 ' role. Both strings must match the attribute above exactly, or the lookup fails
                 ' at run time.
-                Return DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbMediaChannel)("LightSwitchApplication.tbClientItem_tbMediaChannel", "tbMediaChannel").Value
+                Return DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbMediaChannel)("LightSwitchApplication.tbClientItem_tbMediaChannel", "tbMediaChannel").Value
             End Get
             Set(value As LightSwitchApplication.Implementation.tbMediaChannel)
-                DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbMediaChannel)("LightSwitchApplication.tbClientItem_tbMediaChannel", "tbMediaChannel").Value = value
+                DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbMediaChannel)("LightSwitchApplication.tbClientItem_tbMediaChannel", "tbMediaChannel").Value = value
             End Set
         End Property
 
@@ -549,56 +549,56 @@ Namespace Implementation
         ''' </summary>
         <System.ComponentModel.Browsable(False)>
         <System.Runtime.Serialization.DataMember()>
-        Public Property tbMediaChannelReference As System.Data.Objects.DataClasses.EntityReference(Of LightSwitchApplication.Implementation.tbMediaChannel)
+        Public Property tbMediaChannelReference As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of LightSwitchApplication.Implementation.tbMediaChannel)
             Get
-                Return DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbMediaChannel)("LightSwitchApplication.tbClientItem_tbMediaChannel", "tbMediaChannel")
+                Return DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbMediaChannel)("LightSwitchApplication.tbClientItem_tbMediaChannel", "tbMediaChannel")
             End Get
-            Set(value As System.Data.Objects.DataClasses.EntityReference(Of LightSwitchApplication.Implementation.tbMediaChannel))
+            Set(value As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of LightSwitchApplication.Implementation.tbMediaChannel))
                 ' Nothing is ignored, so a serializer that supplies no reference leaves the
                 ' current one in place. The relationship name and role must match the
                 ' EdmRelationshipNavigationProperty on tbMediaChannel.
-                If value IsNot Nothing Then DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of LightSwitchApplication.Implementation.tbMediaChannel)("LightSwitchApplication.tbClientItem_tbMediaChannel", "tbMediaChannel", value)
+                If value IsNot Nothing Then DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of LightSwitchApplication.Implementation.tbMediaChannel)("LightSwitchApplication.tbClientItem_tbMediaChannel", "tbMediaChannel", value)
             End Set
         End Property
 
         <System.Xml.Serialization.XmlIgnore()>
         <System.Xml.Serialization.SoapIgnore()>
         <System.Runtime.Serialization.DataMember()>
-        <System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("LightSwitchApplication", "tbClientItem_tbClientObjective", "tbClientObjective")>
-        Public Property tbClientObjectivesCollection As System.Data.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbClientObjective)
+        <System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("LightSwitchApplication", "tbClientItem_tbClientObjective", "tbClientObjective")>
+        Public Property tbClientObjectivesCollection As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbClientObjective)
             Get
-                Return DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of LightSwitchApplication.Implementation.tbClientObjective)("LightSwitchApplication.tbClientItem_tbClientObjective", "tbClientObjective")
+                Return DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of LightSwitchApplication.Implementation.tbClientObjective)("LightSwitchApplication.tbClientItem_tbClientObjective", "tbClientObjective")
             End Get
-            Set(value As System.Data.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbClientObjective))
+            Set(value As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbClientObjective))
                 ' Nothing is ignored. A non-null value is handed to InitializeRelatedCollection
                 ' under this relationship name and role.
-                If value IsNot Nothing Then DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of LightSwitchApplication.Implementation.tbClientObjective)("LightSwitchApplication.tbClientItem_tbClientObjective", "tbClientObjective", value)
+                If value IsNot Nothing Then DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of LightSwitchApplication.Implementation.tbClientObjective)("LightSwitchApplication.tbClientItem_tbClientObjective", "tbClientObjective", value)
             End Set
         End Property
 
         <System.Xml.Serialization.XmlIgnore()>
         <System.Xml.Serialization.SoapIgnore()>
         <System.Runtime.Serialization.DataMember()>
-        <System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("LightSwitchApplication", "tbClientItem_tbFitnessEvaluation", "tbFitnessEvaluation")>
-        Public Property tbFitnessEvaluations As System.Data.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbFitnessEvaluation)
+        <System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("LightSwitchApplication", "tbClientItem_tbFitnessEvaluation", "tbFitnessEvaluation")>
+        Public Property tbFitnessEvaluations As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbFitnessEvaluation)
             Get
-                Return DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of LightSwitchApplication.Implementation.tbFitnessEvaluation)("LightSwitchApplication.tbClientItem_tbFitnessEvaluation", "tbFitnessEvaluation")
+                Return DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of LightSwitchApplication.Implementation.tbFitnessEvaluation)("LightSwitchApplication.tbClientItem_tbFitnessEvaluation", "tbFitnessEvaluation")
             End Get
-            Set(value As System.Data.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbFitnessEvaluation))
-                If value IsNot Nothing Then DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of LightSwitchApplication.Implementation.tbFitnessEvaluation)("LightSwitchApplication.tbClientItem_tbFitnessEvaluation", "tbFitnessEvaluation", value)
+            Set(value As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbFitnessEvaluation))
+                If value IsNot Nothing Then DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of LightSwitchApplication.Implementation.tbFitnessEvaluation)("LightSwitchApplication.tbClientItem_tbFitnessEvaluation", "tbFitnessEvaluation", value)
             End Set
         End Property
 
         <System.Xml.Serialization.XmlIgnore()>
         <System.Xml.Serialization.SoapIgnore()>
         <System.Runtime.Serialization.DataMember()>
-        <System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("LightSwitchApplication", "tbClientItem_tbClientMihaLevel", "tbClientMihaLevel")>
-        Public Property tbClientMihaLevelsCollection As System.Data.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbClientMihaLevel)
+        <System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("LightSwitchApplication", "tbClientItem_tbClientMihaLevel", "tbClientMihaLevel")>
+        Public Property tbClientMihaLevelsCollection As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbClientMihaLevel)
             Get
-                Return DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of LightSwitchApplication.Implementation.tbClientMihaLevel)("LightSwitchApplication.tbClientItem_tbClientMihaLevel", "tbClientMihaLevel")
+                Return DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of LightSwitchApplication.Implementation.tbClientMihaLevel)("LightSwitchApplication.tbClientItem_tbClientMihaLevel", "tbClientMihaLevel")
             End Get
-            Set(value As System.Data.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbClientMihaLevel))
-                If value IsNot Nothing Then DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of LightSwitchApplication.Implementation.tbClientMihaLevel)("LightSwitchApplication.tbClientItem_tbClientMihaLevel", "tbClientMihaLevel", value)
+            Set(value As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbClientMihaLevel))
+                If value IsNot Nothing Then DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of LightSwitchApplication.Implementation.tbClientMihaLevel)("LightSwitchApplication.tbClientItem_tbClientMihaLevel", "tbClientMihaLevel", value)
             End Set
         End Property
 
@@ -609,39 +609,39 @@ Namespace Implementation
         <System.Xml.Serialization.XmlIgnore()>
         <System.Xml.Serialization.SoapIgnore()>
         <System.Runtime.Serialization.DataMember()>
-        <System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("LightSwitchApplication", "tbClientPayment_tbClientItem", "tbClientPayment")>
-        Public Property tbClientPayments As System.Data.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbClientPayment)
+        <System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("LightSwitchApplication", "tbClientPayment_tbClientItem", "tbClientPayment")>
+        Public Property tbClientPayments As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbClientPayment)
             Get
-                Return DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of LightSwitchApplication.Implementation.tbClientPayment)("LightSwitchApplication.tbClientPayment_tbClientItem", "tbClientPayment")
+                Return DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of LightSwitchApplication.Implementation.tbClientPayment)("LightSwitchApplication.tbClientPayment_tbClientItem", "tbClientPayment")
             End Get
-            Set(value As System.Data.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbClientPayment))
-                If value IsNot Nothing Then DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of LightSwitchApplication.Implementation.tbClientPayment)("LightSwitchApplication.tbClientPayment_tbClientItem", "tbClientPayment", value)
+            Set(value As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of LightSwitchApplication.Implementation.tbClientPayment))
+                If value IsNot Nothing Then DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of LightSwitchApplication.Implementation.tbClientPayment)("LightSwitchApplication.tbClientPayment_tbClientItem", "tbClientPayment", value)
             End Set
         End Property
 
         <System.Xml.Serialization.XmlIgnore()>
         <System.Xml.Serialization.SoapIgnore()>
         <System.Runtime.Serialization.DataMember()>
-        <System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("LightSwitchApplication", "tbClientItem_tbSaleService", "tbSaleService")>
+        <System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("LightSwitchApplication", "tbClientItem_tbSaleService", "tbSaleService")>
         Public Property PreferredService As LightSwitchApplication.Implementation.tbSaleService
             Get
-                Return DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbSaleService)("LightSwitchApplication.tbClientItem_tbSaleService", "tbSaleService").Value
+                Return DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbSaleService)("LightSwitchApplication.tbClientItem_tbSaleService", "tbSaleService").Value
             End Get
             Set(value As LightSwitchApplication.Implementation.tbSaleService)
-                DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbSaleService)("LightSwitchApplication.tbClientItem_tbSaleService", "tbSaleService").Value = value
+                DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbSaleService)("LightSwitchApplication.tbClientItem_tbSaleService", "tbSaleService").Value = value
             End Set
         End Property
 
         <System.ComponentModel.Browsable(False)>
         <System.Runtime.Serialization.DataMember()>
-        Public Property PreferredServiceReference As System.Data.Objects.DataClasses.EntityReference(Of LightSwitchApplication.Implementation.tbSaleService)
+        Public Property PreferredServiceReference As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of LightSwitchApplication.Implementation.tbSaleService)
             Get
-                Return DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbSaleService)("LightSwitchApplication.tbClientItem_tbSaleService", "tbSaleService")
+                Return DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of LightSwitchApplication.Implementation.tbSaleService)("LightSwitchApplication.tbClientItem_tbSaleService", "tbSaleService")
             End Get
-            Set(value As System.Data.Objects.DataClasses.EntityReference(Of LightSwitchApplication.Implementation.tbSaleService))
+            Set(value As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of LightSwitchApplication.Implementation.tbSaleService))
                 ' As with tbMediaChannelReference, Nothing is ignored. The names must match the
                 ' relationship attribute on PreferredService.
-                If value IsNot Nothing Then DirectCast(Me, System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of LightSwitchApplication.Implementation.tbSaleService)("LightSwitchApplication.tbClientItem_tbSaleService", "tbSaleService", value)
+                If value IsNot Nothing Then DirectCast(Me, System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of LightSwitchApplication.Implementation.tbSaleService)("LightSwitchApplication.tbClientItem_tbSaleService", "tbSaleService", value)
             End Set
         End Property
 

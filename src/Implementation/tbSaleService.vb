@@ -6,12 +6,12 @@ Namespace Implementation
 ''' write made through them is tracked and notified.
 ''' </summary>
 <Global.System.Serializable(),
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="LightSwitchApplication", Name:="tbSaleService"),
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="LightSwitchApplication", Name:="tbSaleService"),
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True),
  Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "14.0.0.0"),
  Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
 Public Class tbSaleService
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     Implements Global.LightSwitchApplication.tbSaleService.DetailsClass.IImplementation
     Implements Global.Microsoft.LightSwitch.Internal.ICreatedModifiedPropertiesImplementation
 
@@ -61,7 +61,7 @@ Public Class tbSaleService
         Return saleService
     End Function
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Id() As Integer
         Get
@@ -85,7 +85,7 @@ Public Class tbSaleService
     ''' <summary>
     ''' IsNullable:=False is model and store metadata; the setter itself still accepts Nothing.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Name() As String
         Get
@@ -100,7 +100,7 @@ Public Class tbSaleService
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Type() As String
         Get
@@ -117,7 +117,7 @@ Public Class tbSaleService
     ''' Cost is the only nullable number. PVP, ValidationPeriod and SessionsNumber always hold a
     ''' value, 0 by default.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Cost() As System.Nullable(Of Decimal)
         Get
@@ -130,7 +130,7 @@ Public Class tbSaleService
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property PVP() As Decimal
         Get
@@ -143,7 +143,7 @@ Public Class tbSaleService
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property ValidationPeriod() As Short
         Get
@@ -156,7 +156,7 @@ Public Class tbSaleService
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property SessionsNumber() As Decimal
         Get
@@ -169,7 +169,7 @@ Public Class tbSaleService
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property IsActive() As Boolean
         Get
@@ -182,7 +182,7 @@ Public Class tbSaleService
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Obs() As String
         Get
@@ -195,7 +195,7 @@ Public Class tbSaleService
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property CreatedBy() As String
         Get
@@ -208,7 +208,7 @@ Public Class tbSaleService
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Created() As System.Nullable(Of System.DateTimeOffset)
         Get
@@ -221,7 +221,7 @@ Public Class tbSaleService
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property ModifiedBy() As String
         Get
@@ -234,7 +234,7 @@ Public Class tbSaleService
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Modified() As System.Nullable(Of System.DateTimeOffset)
         Get
@@ -247,14 +247,14 @@ Public Class tbSaleService
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property RowVersion() As Byte()
         Get
             ' GetValidValue returns a copy of the array, and Nothing stays Nothing. Changing the
             ' returned bytes leaves the stored value alone; assign a new array through the setter
             ' instead.
-            Return Global.System.Data.Objects.DataClasses.StructuralObject.GetValidValue(_RowVersion)
+            Return Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.GetValidValue(_RowVersion)
         End Get
         Set(ByVal value As Byte())
             ReportPropertyChanging("RowVersion")
@@ -270,19 +270,19 @@ Public Class tbSaleService
     <Global.System.Xml.Serialization.XmlIgnore(),
      Global.System.Xml.Serialization.SoapIgnore(),
      Global.System.Runtime.Serialization.DataMemberAttribute(),
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("LightSwitchApplication", "tbClientPayment_tbSaleService", "tbClientPayment")>
-    Public Property tbClientPayments() As Global.System.Data.Objects.DataClasses.EntityCollection(Of tbClientPayment)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("LightSwitchApplication", "tbClientPayment_tbSaleService", "tbClientPayment")>
+    Public Property tbClientPayments() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of tbClientPayment)
         Get
             ' The collection is owned by the RelationshipManager. The relationship name and end
             ' name must match the model's tbClientPayment_tbSaleService association, or the lookup
             ' fails.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of tbClientPayment)("LightSwitchApplication.tbClientPayment_tbSaleService", "tbClientPayment")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of tbClientPayment)("LightSwitchApplication.tbClientPayment_tbSaleService", "tbClientPayment")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityCollection(Of tbClientPayment))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of tbClientPayment))
             ' Nothing is ignored and the existing collection stays in place. A non-null value goes
             ' to InitializeRelatedCollection, which is how a deserialized collection is attached.
             If value IsNot Nothing Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of tbClientPayment)("LightSwitchApplication.tbClientPayment_tbSaleService", "tbClientPayment", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of tbClientPayment)("LightSwitchApplication.tbClientPayment_tbSaleService", "tbClientPayment", value)
             End If
         End Set
     End Property
@@ -290,16 +290,16 @@ Public Class tbSaleService
     <Global.System.Xml.Serialization.XmlIgnore(),
      Global.System.Xml.Serialization.SoapIgnore(),
      Global.System.Runtime.Serialization.DataMemberAttribute(),
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("LightSwitchApplication", "tbClientItem_tbSaleService", "tbClientItem")>
-    Public Property tbClient() As Global.System.Data.Objects.DataClasses.EntityCollection(Of tbClientItem)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("LightSwitchApplication", "tbClientItem_tbSaleService", "tbClientItem")>
+    Public Property tbClient() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of tbClientItem)
         Get
             ' Returns the related tbClientItem collection of the tbClientItem_tbSaleService
             ' association. The setter follows the same Nothing rule as tbClientPayments.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of tbClientItem)("LightSwitchApplication.tbClientItem_tbSaleService", "tbClientItem")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of tbClientItem)("LightSwitchApplication.tbClientItem_tbSaleService", "tbClientItem")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityCollection(Of tbClientItem))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of tbClientItem))
             If value IsNot Nothing Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of tbClientItem)("LightSwitchApplication.tbClientItem_tbSaleService", "tbClientItem", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of tbClientItem)("LightSwitchApplication.tbClientItem_tbSaleService", "tbClientItem", value)
             End If
         End Set
     End Property
