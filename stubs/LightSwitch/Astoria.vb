@@ -1,6 +1,7 @@
 ' Stand-in for the LightSwitch server runtime (Microsoft.LightSwitch.*): the implementation of an OData
 ' (Astoria) data source, read and written through the application's DataServiceContext.
 Imports System.Data.Common
+Imports System.Data.Entity
 Imports System.Data.Entity.Core.Metadata.Edm
 Imports System.Data.Entity.Core.Objects
 Imports Microsoft.LightSwitch
