@@ -14,14 +14,9 @@ Namespace Microsoft.Data.Edm
         Function FindPropertyType(entityTypeName As String, propertyName As String) As String
     End Interface
 
-    Friend NotInheritable Class EdmProperty
-        Friend TypeName As String
-        Friend IsNullable As Boolean
-    End Class
-
     Friend NotInheritable Class EdmEntityType
         Friend ReadOnly KeyNames As New List(Of String)
-        Friend ReadOnly Properties As New Dictionary(Of String, EdmProperty)
+        Friend ReadOnly Properties As New Dictionary(Of String, String)
     End Class
 
     Friend NotInheritable Class EdmModel
@@ -41,8 +36,8 @@ Namespace Microsoft.Data.Edm
         End Function
 
         Public Function FindPropertyType(entityTypeName As String, propertyName As String) As String Implements IEdmModel.FindPropertyType
-            Dim found As EdmProperty = Nothing
-            If EntityTypes(entityTypeName).Properties.TryGetValue(propertyName, found) Then Return found.TypeName
+            Dim found As String = Nothing
+            If EntityTypes(entityTypeName).Properties.TryGetValue(propertyName, found) Then Return found
             Return Nothing
         End Function
     End Class
@@ -71,9 +66,7 @@ Namespace Microsoft.Data.Edm.Csdl
                         entityType.KeyNames.Add(CStr(keyRef.Attribute("Name")))
                     Next
                     For Each prop In typeElement.Elements(edm + "Property")
-                        entityType.Properties(CStr(prop.Attribute("Name"))) = New EdmProperty With {
-                            .TypeName = CStr(prop.Attribute("Type")),
-                            .IsNullable = Not String.Equals(CStr(prop.Attribute("Nullable")), "false", StringComparison.OrdinalIgnoreCase)}
+                        entityType.Properties(CStr(prop.Attribute("Name"))) = CStr(prop.Attribute("Type"))
                     Next
                     model.EntityTypes(ns & "." & CStr(typeElement.Attribute("Name"))) = entityType
                 Next
