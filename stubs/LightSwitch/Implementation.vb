@@ -212,8 +212,8 @@ Namespace Microsoft.LightSwitch.ServerGenerated.Implementation
         End Sub
 
         ''' <summary>
-        ''' Refuses a row with an empty required column or a stale RowVersion; otherwise gives new rows their Id,
-        ''' every written row a new RowVersion and its audit values, writes the rows and accepts the changes.
+        ''' Refuses a row with an empty required column or reference, or a stale RowVersion; otherwise gives new rows
+        ''' their Id, every written row a new RowVersion and its audit values, writes the rows and accepts the changes.
         ''' </summary>
         Friend Shared Sub Save(context As ObjectContext, entries As List(Of ObjectStateEntry))
             Dim user = Environment.UserName
@@ -226,6 +226,9 @@ Namespace Microsoft.LightSwitch.ServerGenerated.Implementation
                     If entry.State <> EntityState.Deleted Then
                         For Each p In type.Properties.Where(Function(x) Not x.Nullable AndAlso x IsNot version AndAlso Not type.KeyMembers.Contains(x.Name))
                             If Value(entry.Entity, p.Name) Is Nothing Then Throw New InvalidOperationException("Cannot save " & type.Name & ": " & p.Name & " is required.")
+                        Next
+                        For Each n In type.NavigationProperties.Where(Function(x) x.ToEndMember.RelationshipMultiplicity = RelationshipMultiplicity.One)
+                            If Value(entry.Entity, n.Name) Is Nothing Then Throw New InvalidOperationException("Cannot save " & type.Name & ": " & n.Name & " is required.")
                         Next
                     End If
                     If entry.State <> EntityState.Added AndAlso version IsNot Nothing Then
