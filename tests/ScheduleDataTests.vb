@@ -142,4 +142,29 @@ Public Class ScheduleDataTests
             Assert.Null(data.Schedules_SingleOrDefault(Nothing))
         End Using
     End Sub
+    <Fact>
+    Public Sub ServiceRefusesAStaleEditAndAMissingSubject()
+        Dim id As Integer
+        Using context = TestHost.NewContext()
+            Dim data = context.DataWorkspace.ScheduleData
+            Dim schedule = AddSchedule(data, "Aerobics", New Date(2026, 7, 1, 10, 0, 0))
+            data.SaveChanges()
+            id = schedule.Id
+        End Using
+        Using stale = TestHost.NewContext()
+            Dim staleSchedule = stale.DataWorkspace.ScheduleData.Schedules_Single(id)
+            Using fresh = TestHost.NewContext()
+                fresh.DataWorkspace.ScheduleData.Schedules_Single(id).subject = "Aerobics (fresh)"
+                fresh.DataWorkspace.ScheduleData.SaveChanges()
+            End Using
+            staleSchedule.subject = "Aerobics (stale)"
+            Assert.Contains("412", Assert.ThrowsAny(Of Exception)(Sub() stale.DataWorkspace.ScheduleData.SaveChanges()).Message)
+        End Using
+        Using context = TestHost.NewContext()
+            Dim data = context.DataWorkspace.ScheduleData
+            Assert.Equal("Aerobics (fresh)", data.Schedules_Single(id).subject)
+            AddSchedule(data, Nothing, New Date(2026, 7, 2, 10, 0, 0))
+            Assert.Contains("400", Assert.ThrowsAny(Of Exception)(Sub() data.SaveChanges()).Message)
+        End Using
+    End Sub
 End Class
