@@ -240,7 +240,7 @@ Namespace Microsoft.LightSwitch.ServerGenerated.Implementation
                     End If
                 Next
 
-                Dim written As New List(Of ObjectStateEntry)
+                Dim written As New List(Of KeyValuePair(Of Object, EntitySetBase))
                 For Each entry In entries
                     Dim type = DirectCast(entry.EntitySet.ElementType, EntityType)
                     Dim table = TableOf(context.DefaultContainerName & "." & entry.EntitySet.Name)
@@ -266,17 +266,16 @@ Namespace Microsoft.LightSwitch.ServerGenerated.Implementation
                         audit.Modified = now
                         audit.ModifiedBy = user
                     End If
-                    written.Add(entry)
+                    written.Add(New KeyValuePair(Of Object, EntitySetBase)(entry.Entity, entry.EntitySet))
                 Next
-                Dim rows = written.Select(Function(e) New With {.Entity = e.Entity, .Set = e.EntitySet}).ToList()
                 context.AcceptAllChanges()
 
-                For Each r In rows
+                For Each r In written
                     Dim row As New Dictionary(Of String, Object)
-                    For Each p In DirectCast(r.Set.ElementType, EntityType).Properties
-                        row(p.Name) = Value(r.Entity, p.Name)
+                    For Each p In DirectCast(r.Value.ElementType, EntityType).Properties
+                        row(p.Name) = Value(r.Key, p.Name)
                     Next
-                    TableOf(context.DefaultContainerName & "." & r.Set.Name).Rows(CInt(row(r.Set.ElementType.KeyMembers(0).Name))) = row
+                    TableOf(context.DefaultContainerName & "." & r.Value.Name).Rows(CInt(row(r.Value.ElementType.KeyMembers(0).Name))) = row
                 Next
             End SyncLock
         End Sub
