@@ -17,7 +17,7 @@ Public NotInheritable Class Schedule1
 
     <DebuggerNonUserCode(), GeneratedCode("Microsoft.LightSwitch.BuildTasks.CodeGen", "14.0.0.0")> _
     Public Sub New()
-        Me.New(CType(Nothing, EntitySet(Of Schedule1)))
+        Me.New(Nothing)
     End Sub
 
     <DebuggerNonUserCode(), GeneratedCode("Microsoft.LightSwitch.BuildTasks.CodeGen", "14.0.0.0")> _

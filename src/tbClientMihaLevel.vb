@@ -30,7 +30,7 @@ Public NotInheritable Class tbClientMihaLevel
         ' This passes Nothing as the entity set, so the instance starts in no set.
         ' DataWorkspace reaches the workspace only through the entity set, so code that needs
         ' the workspace should build the entity with a set.
-        Me.New(CType(Nothing, Microsoft.LightSwitch.Framework.EntitySet(Of tbClientMihaLevel)))
+        Me.New(Nothing)
     End Sub
     
     <System.Diagnostics.CodeAnalysis.SuppressMessage("Microsoft.Performance", "CA1811")> _ 
@@ -67,9 +67,9 @@ Public NotInheritable Class tbClientMihaLevel
     Private ReadOnly Property DataWorkspace As DataWorkspace
         Get
             ' This walks from the entity's details to its entity set, then to the set's
-            ' details, its data service and finally that service's data workspace. Each CType
-            ' throws InvalidCastException if an object in the chain is not of the named type.
-            Return CType(CType(CType(Me.Details, Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of tbClientMihaLevel, tbClientMihaLevel.DetailsClass)).EntitySet, Microsoft.LightSwitch.Framework.Base.ObjectWithDetails(Of Microsoft.LightSwitch.Framework.EntitySet(Of tbClientMihaLevel), Microsoft.LightSwitch.Details.Framework.EntitySetDetails(Of tbClientMihaLevel))).Details.DataService.Details.DataWorkspace, DataWorkspace)
+            ' details, its data service and finally that service's data workspace. The CType
+            ' throws InvalidCastException if that workspace is not a DataWorkspace.
+            Return CType(Me.Details.EntitySet.Details.DataService.Details.DataWorkspace, DataWorkspace)
         End Get
     End Property
     

@@ -20,9 +20,8 @@ Public NotInheritable Class tbMediaChannel
     ''' </summary>
     <DebuggerNonUserCode(), GeneratedCode("Microsoft.LightSwitch.BuildTasks.CodeGen", "14.0.0.0")> _
     Public Sub New()
-        ' The CType gives Nothing a type, so this call binds to the EntitySet overload. The
-        ' entity is created with no entity set passed in.
-        Me.New(CType(Nothing, EntitySet(Of tbMediaChannel)))
+        ' The entity is created with no entity set passed in.
+        Me.New(Nothing)
     End Sub
 
     ''' <summary>

@@ -17,7 +17,7 @@ Public NotInheritable Class tbSaleService
 
     <DebuggerNonUserCode(), GeneratedCode("Microsoft.LightSwitch.BuildTasks.CodeGen", "14.0.0.0")> _
     Public Sub New()
-        Me.New(CType(Nothing, EntitySet(Of tbSaleService)))
+        Me.New(Nothing)
     End Sub
 
     <DebuggerNonUserCode(), GeneratedCode("Microsoft.LightSwitch.BuildTasks.CodeGen", "14.0.0.0")> _

@@ -127,11 +127,10 @@ Public Class __DataServiceFactory
 
     Protected Overrides Function CreateDataServiceImplementation(Of TDataService As Class)(dataService As TDataService) As Global.Microsoft.LightSwitch.Internal.IDataServiceImplementation
         If GetType(TDataService).Equals(GetType(Global.LightSwitchApplication.Implementation.ApplicationDataDataService)) Then
-            ' Going through CObj lets the generic argument be cast to IDataService. DirectCast
-            ' throws InvalidCastException if it does not implement it.
-            Return New Global.LightSwitchApplication.Implementation.ApplicationDataServiceImplementation(DirectCast(CObj(dataService), Global.Microsoft.LightSwitch.IDataService))
+            ' DirectCast throws InvalidCastException if the data service does not implement IDataService.
+            Return New Global.LightSwitchApplication.Implementation.ApplicationDataServiceImplementation(DirectCast(dataService, Global.Microsoft.LightSwitch.IDataService))
         ElseIf GetType(TDataService).Equals(GetType(Global.LightSwitchApplication.Implementation.ScheduleDataDataService)) Then
-            Return New Global.LightSwitchApplication.Implementation.ScheduleDataServiceImplementation(DirectCast(CObj(dataService), Global.Microsoft.LightSwitch.IDataService))
+            Return New Global.LightSwitchApplication.Implementation.ScheduleDataServiceImplementation(DirectCast(dataService, Global.Microsoft.LightSwitch.IDataService))
         End If
         Return MyBase.CreateDataServiceImplementation(dataService)
     End Function

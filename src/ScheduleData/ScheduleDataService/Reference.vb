@@ -144,7 +144,7 @@ Namespace Global.ScheduleData.ScheduleDataService
                 Finally
                     ' The reader is disposed in Finally, so it is released even when Parse throws
                     ' on malformed model text.
-                    CType(reader, Global.System.IDisposable).Dispose()
+                    reader.Dispose()
                 End Try
             End Function
             
