@@ -220,8 +220,7 @@ Public NotInheritable Class Schedule
         End Sub
 
         Private Shared Function __Schedule_AllowSaveWithErrors(ByVal e As Schedule) As Boolean
-            Dim __result = False
-            Return __result
+            Return False
         End Function
 
         Public Sub New()
@@ -379,16 +378,14 @@ Public NotInheritable Class Schedule
             End Sub
 
             Private Shared Function _Id_ComputeIsReadOnly(ByVal e As Schedule) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Id_Validate(ByVal e As Schedule, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Id_GetImplementationValue(ByVal d As Schedule.DetailsClass) As Integer
-                Dim __result = d.ImplementationEntity.Id
-                Return __result
+                Return d.ImplementationEntity.Id
             End Function
 
             Private Shared Sub _Id_SetImplementationValue(ByVal d As Schedule.DetailsClass, ByVal v As Integer)
@@ -403,16 +400,14 @@ Public NotInheritable Class Schedule
             End Sub
 
             Private Shared Function _subject_ComputeIsReadOnly(ByVal e As Schedule) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _subject_Validate(ByVal e As Schedule, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _subject_GetImplementationValue(ByVal d As Schedule.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.subject
-                Return __result
+                Return d.ImplementationEntity.subject
             End Function
 
             Private Shared Sub _subject_SetImplementationValue(ByVal d As Schedule.DetailsClass, ByVal v As String)
@@ -427,16 +422,14 @@ Public NotInheritable Class Schedule
             End Sub
 
             Private Shared Function _startTime_ComputeIsReadOnly(ByVal e As Schedule) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _startTime_Validate(ByVal e As Schedule, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _startTime_GetImplementationValue(ByVal d As Schedule.DetailsClass) As Date
-                Dim __result = d.ImplementationEntity.startTime
-                Return __result
+                Return d.ImplementationEntity.startTime
             End Function
 
             Private Shared Sub _startTime_SetImplementationValue(ByVal d As Schedule.DetailsClass, ByVal v As Date)
@@ -451,16 +444,14 @@ Public NotInheritable Class Schedule
             End Sub
 
             Private Shared Function _endTime_ComputeIsReadOnly(ByVal e As Schedule) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _endTime_Validate(ByVal e As Schedule, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _endTime_GetImplementationValue(ByVal d As Schedule.DetailsClass) As Date
-                Dim __result = d.ImplementationEntity.endTime
-                Return __result
+                Return d.ImplementationEntity.endTime
             End Function
 
             Private Shared Sub _endTime_SetImplementationValue(ByVal d As Schedule.DetailsClass, ByVal v As Date)
@@ -475,16 +466,14 @@ Public NotInheritable Class Schedule
             End Sub
 
             Private Shared Function _allDay_ComputeIsReadOnly(ByVal e As Schedule) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _allDay_Validate(ByVal e As Schedule, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _allDay_GetImplementationValue(ByVal d As Schedule.DetailsClass) As Nullable(Of Boolean)
-                Dim __result = d.ImplementationEntity.allDay
-                Return __result
+                Return d.ImplementationEntity.allDay
             End Function
 
             Private Shared Sub _allDay_SetImplementationValue(ByVal d As Schedule.DetailsClass, ByVal v As Nullable(Of Boolean))
@@ -499,16 +488,14 @@ Public NotInheritable Class Schedule
             End Sub
 
             Private Shared Function _recurrence_ComputeIsReadOnly(ByVal e As Schedule) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _recurrence_Validate(ByVal e As Schedule, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _recurrence_GetImplementationValue(ByVal d As Schedule.DetailsClass) As Nullable(Of Boolean)
-                Dim __result = d.ImplementationEntity.recurrence
-                Return __result
+                Return d.ImplementationEntity.recurrence
             End Function
 
             Private Shared Sub _recurrence_SetImplementationValue(ByVal d As Schedule.DetailsClass, ByVal v As Nullable(Of Boolean))
@@ -523,16 +510,14 @@ Public NotInheritable Class Schedule
             End Sub
 
             Private Shared Function _recurrenceRule_ComputeIsReadOnly(ByVal e As Schedule) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _recurrenceRule_Validate(ByVal e As Schedule, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _recurrenceRule_GetImplementationValue(ByVal d As Schedule.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.recurrenceRule
-                Return __result
+                Return d.ImplementationEntity.recurrenceRule
             End Function
 
             Private Shared Sub _recurrenceRule_SetImplementationValue(ByVal d As Schedule.DetailsClass, ByVal v As String)
@@ -547,16 +532,14 @@ Public NotInheritable Class Schedule
             End Sub
 
             Private Shared Function _CreatedBy_ComputeIsReadOnly(ByVal e As Schedule) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _CreatedBy_Validate(ByVal e As Schedule, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _CreatedBy_GetImplementationValue(ByVal d As Schedule.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.CreatedBy
-                Return __result
+                Return d.ImplementationEntity.CreatedBy
             End Function
 
             Private Shared Sub _CreatedBy_OnValueChanged(ByVal e As Schedule)
@@ -567,16 +550,14 @@ Public NotInheritable Class Schedule
             End Sub
 
             Private Shared Function _Created_ComputeIsReadOnly(ByVal e As Schedule) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Created_Validate(ByVal e As Schedule, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Created_GetImplementationValue(ByVal d As Schedule.DetailsClass) As Nullable(Of DateTimeOffset)
-                Dim __result = d.ImplementationEntity.Created
-                Return __result
+                Return d.ImplementationEntity.Created
             End Function
 
             Private Shared Sub _Created_OnValueChanged(ByVal e As Schedule)
@@ -587,16 +568,14 @@ Public NotInheritable Class Schedule
             End Sub
 
             Private Shared Function _ModifiedBy_ComputeIsReadOnly(ByVal e As Schedule) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _ModifiedBy_Validate(ByVal e As Schedule, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _ModifiedBy_GetImplementationValue(ByVal d As Schedule.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.ModifiedBy
-                Return __result
+                Return d.ImplementationEntity.ModifiedBy
             End Function
 
             Private Shared Sub _ModifiedBy_OnValueChanged(ByVal e As Schedule)
@@ -607,16 +586,14 @@ Public NotInheritable Class Schedule
             End Sub
 
             Private Shared Function _Modified_ComputeIsReadOnly(ByVal e As Schedule) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Modified_Validate(ByVal e As Schedule, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Modified_GetImplementationValue(ByVal d As Schedule.DetailsClass) As Nullable(Of DateTimeOffset)
-                Dim __result = d.ImplementationEntity.Modified
-                Return __result
+                Return d.ImplementationEntity.Modified
             End Function
 
             Private Shared Sub _Modified_OnValueChanged(ByVal e As Schedule)
@@ -627,16 +604,14 @@ Public NotInheritable Class Schedule
             End Sub
 
             Private Shared Function _RowVersion_ComputeIsReadOnly(ByVal e As Schedule) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _RowVersion_Validate(ByVal e As Schedule, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _RowVersion_GetImplementationValue(ByVal d As Schedule.DetailsClass) As Byte()
-                Dim __result = d.ImplementationEntity.RowVersion
-                Return __result
+                Return d.ImplementationEntity.RowVersion
             End Function
 
             Private Shared Sub _RowVersion_SetImplementationValue(ByVal d As Schedule.DetailsClass, ByVal v As Byte())

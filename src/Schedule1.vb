@@ -214,8 +214,7 @@ Public NotInheritable Class Schedule1
         End Sub
 
         Private Shared Function __Schedule1_AllowSaveWithErrors(ByVal e As Schedule1) As Boolean
-            Dim __result = False
-            Return __result
+            Return False
         End Function
 
         Public Sub New()
@@ -373,16 +372,14 @@ Public NotInheritable Class Schedule1
             End Sub
 
             Private Shared Function _Id_ComputeIsReadOnly(ByVal e As Schedule1) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Id_Validate(ByVal e As Schedule1, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Id_GetImplementationValue(ByVal d As Schedule1.DetailsClass) As Integer
-                Dim __result = d.ImplementationEntity.Id
-                Return __result
+                Return d.ImplementationEntity.Id
             End Function
 
             Private Shared Sub _Id_OnValueChanged(ByVal e As Schedule1)
@@ -393,16 +390,14 @@ Public NotInheritable Class Schedule1
             End Sub
 
             Private Shared Function _subject_ComputeIsReadOnly(ByVal e As Schedule1) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _subject_Validate(ByVal e As Schedule1, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _subject_GetImplementationValue(ByVal d As Schedule1.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.subject
-                Return __result
+                Return d.ImplementationEntity.subject
             End Function
 
             Private Shared Sub _subject_SetImplementationValue(ByVal d As Schedule1.DetailsClass, ByVal v As String)
@@ -417,16 +412,14 @@ Public NotInheritable Class Schedule1
             End Sub
 
             Private Shared Function _startTime_ComputeIsReadOnly(ByVal e As Schedule1) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _startTime_Validate(ByVal e As Schedule1, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _startTime_GetImplementationValue(ByVal d As Schedule1.DetailsClass) As Date
-                Dim __result = d.ImplementationEntity.startTime
-                Return __result
+                Return d.ImplementationEntity.startTime
             End Function
 
             Private Shared Sub _startTime_SetImplementationValue(ByVal d As Schedule1.DetailsClass, ByVal v As Date)
@@ -441,16 +434,14 @@ Public NotInheritable Class Schedule1
             End Sub
 
             Private Shared Function _endTime_ComputeIsReadOnly(ByVal e As Schedule1) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _endTime_Validate(ByVal e As Schedule1, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _endTime_GetImplementationValue(ByVal d As Schedule1.DetailsClass) As Date
-                Dim __result = d.ImplementationEntity.endTime
-                Return __result
+                Return d.ImplementationEntity.endTime
             End Function
 
             Private Shared Sub _endTime_SetImplementationValue(ByVal d As Schedule1.DetailsClass, ByVal v As Date)
@@ -465,16 +456,14 @@ Public NotInheritable Class Schedule1
             End Sub
 
             Private Shared Function _allDay_ComputeIsReadOnly(ByVal e As Schedule1) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _allDay_Validate(ByVal e As Schedule1, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _allDay_GetImplementationValue(ByVal d As Schedule1.DetailsClass) As Nullable(Of Boolean)
-                Dim __result = d.ImplementationEntity.allDay
-                Return __result
+                Return d.ImplementationEntity.allDay
             End Function
 
             Private Shared Sub _allDay_SetImplementationValue(ByVal d As Schedule1.DetailsClass, ByVal v As Nullable(Of Boolean))
@@ -489,16 +478,14 @@ Public NotInheritable Class Schedule1
             End Sub
 
             Private Shared Function _recurrence_ComputeIsReadOnly(ByVal e As Schedule1) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _recurrence_Validate(ByVal e As Schedule1, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _recurrence_GetImplementationValue(ByVal d As Schedule1.DetailsClass) As Nullable(Of Boolean)
-                Dim __result = d.ImplementationEntity.recurrence
-                Return __result
+                Return d.ImplementationEntity.recurrence
             End Function
 
             Private Shared Sub _recurrence_SetImplementationValue(ByVal d As Schedule1.DetailsClass, ByVal v As Nullable(Of Boolean))
@@ -513,16 +500,14 @@ Public NotInheritable Class Schedule1
             End Sub
 
             Private Shared Function _recurrenceRule_ComputeIsReadOnly(ByVal e As Schedule1) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _recurrenceRule_Validate(ByVal e As Schedule1, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _recurrenceRule_GetImplementationValue(ByVal d As Schedule1.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.recurrenceRule
-                Return __result
+                Return d.ImplementationEntity.recurrenceRule
             End Function
 
             Private Shared Sub _recurrenceRule_SetImplementationValue(ByVal d As Schedule1.DetailsClass, ByVal v As String)
@@ -537,16 +522,14 @@ Public NotInheritable Class Schedule1
             End Sub
 
             Private Shared Function _CreatedBy_ComputeIsReadOnly(ByVal e As Schedule1) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _CreatedBy_Validate(ByVal e As Schedule1, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _CreatedBy_GetImplementationValue(ByVal d As Schedule1.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.CreatedBy
-                Return __result
+                Return d.ImplementationEntity.CreatedBy
             End Function
 
             Private Shared Sub _CreatedBy_SetImplementationValue(ByVal d As Schedule1.DetailsClass, ByVal v As String)
@@ -561,16 +544,14 @@ Public NotInheritable Class Schedule1
             End Sub
 
             Private Shared Function _Created_ComputeIsReadOnly(ByVal e As Schedule1) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Created_Validate(ByVal e As Schedule1, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Created_GetImplementationValue(ByVal d As Schedule1.DetailsClass) As Nullable(Of DateTimeOffset)
-                Dim __result = d.ImplementationEntity.Created
-                Return __result
+                Return d.ImplementationEntity.Created
             End Function
 
             Private Shared Sub _Created_SetImplementationValue(ByVal d As Schedule1.DetailsClass, ByVal v As Nullable(Of DateTimeOffset))
@@ -585,16 +566,14 @@ Public NotInheritable Class Schedule1
             End Sub
 
             Private Shared Function _ModifiedBy_ComputeIsReadOnly(ByVal e As Schedule1) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _ModifiedBy_Validate(ByVal e As Schedule1, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _ModifiedBy_GetImplementationValue(ByVal d As Schedule1.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.ModifiedBy
-                Return __result
+                Return d.ImplementationEntity.ModifiedBy
             End Function
 
             Private Shared Sub _ModifiedBy_SetImplementationValue(ByVal d As Schedule1.DetailsClass, ByVal v As String)
@@ -609,16 +588,14 @@ Public NotInheritable Class Schedule1
             End Sub
 
             Private Shared Function _Modified_ComputeIsReadOnly(ByVal e As Schedule1) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Modified_Validate(ByVal e As Schedule1, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Modified_GetImplementationValue(ByVal d As Schedule1.DetailsClass) As Nullable(Of DateTimeOffset)
-                Dim __result = d.ImplementationEntity.Modified
-                Return __result
+                Return d.ImplementationEntity.Modified
             End Function
 
             Private Shared Sub _Modified_SetImplementationValue(ByVal d As Schedule1.DetailsClass, ByVal v As Nullable(Of DateTimeOffset))
@@ -633,16 +610,14 @@ Public NotInheritable Class Schedule1
             End Sub
 
             Private Shared Function _RowVersion_ComputeIsReadOnly(ByVal e As Schedule1) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _RowVersion_Validate(ByVal e As Schedule1, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _RowVersion_GetImplementationValue(ByVal d As Schedule1.DetailsClass) As Byte()
-                Dim __result = d.ImplementationEntity.RowVersion
-                Return __result
+                Return d.ImplementationEntity.RowVersion
             End Function
 
             Private Shared Sub _RowVersion_OnValueChanged(ByVal e As Schedule1)

@@ -668,9 +668,7 @@ Public NotInheritable Class tbClientItem
         ''' constructor.
         ''' </summary>
         Private Shared Function __tbClientItem_AllowSaveWithErrors(ByVal e As tbClientItem) As Boolean
-            Dim result As Boolean
-            result = False
-            Return result
+            Return False
         End Function
 
         ''' <summary>
@@ -1124,9 +1122,7 @@ Public NotInheritable Class tbClientItem
             ''' Always False, whatever e is, so this callback never marks Id read-only.
             ''' </summary>
             Private Shared Function _Id_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             ''' <summary>
@@ -1163,9 +1159,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _Name_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             ''' <summary>
@@ -1192,9 +1186,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _Sex_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Sex_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1218,9 +1210,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _BirthDate_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _BirthDate_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1247,9 +1237,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _Height_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             ''' <summary>
@@ -1280,9 +1268,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _EmailAddress_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             ''' <summary>
@@ -1310,9 +1296,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _PhoneNumber1_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _PhoneNumber1_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1336,9 +1320,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _PhoneNumber2_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _PhoneNumber2_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1362,9 +1344,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _JobOrPosition_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _JobOrPosition_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1388,9 +1368,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _Address_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Address_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1414,9 +1392,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _City_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _City_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1440,9 +1416,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _BINumber_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _BINumber_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1466,9 +1440,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _TaxNumber_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _TaxNumber_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1492,9 +1464,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _ExperienceDate_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _ExperienceDate_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1520,9 +1490,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _HasSubscribed_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _HasSubscribed_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1546,9 +1514,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _UnderwareSize_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _UnderwareSize_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1572,9 +1538,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _VestSize_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _VestSize_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1598,9 +1562,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _ElectrodeGluteoSize_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _ElectrodeGluteoSize_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1624,9 +1586,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _ElectrodeLegsSize_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _ElectrodeLegsSize_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1650,9 +1610,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _ElectrodeArmsSize_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _ElectrodeArmsSize_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1676,9 +1634,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _Observations_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Observations_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1706,9 +1662,7 @@ Public NotInheritable Class tbClientItem
             ''' because it has no setter stub, not because of this result.
             ''' </summary>
             Private Shared Function _CreatedBy_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _CreatedBy_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1728,9 +1682,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _Created_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Created_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1753,9 +1705,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _ModifiedBy_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _ModifiedBy_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1775,9 +1725,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _Modified_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Modified_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1797,9 +1745,7 @@ Public NotInheritable Class tbClientItem
             End Sub
 
             Private Shared Function _RowVersion_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _RowVersion_Validate(ByVal e As tbClientItem, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1834,9 +1780,7 @@ Public NotInheritable Class tbClientItem
             ''' Always False, so the media channel link is never marked read-only by this callback.
             ''' </summary>
             Private Shared Function _tbMediaChannel_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             ''' <summary>
@@ -1943,9 +1887,7 @@ Public NotInheritable Class tbClientItem
             ''' callback.
             ''' </summary>
             Private Shared Function _PreferredService_ComputeIsReadOnly(ByVal e As tbClientItem) As Boolean
-                Dim result As Boolean
-                result = False
-                Return result
+                Return False
             End Function
 
             ''' <summary>

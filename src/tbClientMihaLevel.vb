@@ -438,12 +438,11 @@ Public NotInheritable Class tbClientMihaLevel
         End Sub
                 
         ''' <summary>
-        ''' The result starts as False and nothing changes it. The save callback therefore
+        ''' The result is always False. The save callback therefore
         ''' always reports that this entity may not be saved while it has validation errors.
         ''' </summary>
         Private Shared Function __tbClientMihaLevel_AllowSaveWithErrors(ByVal e As tbClientMihaLevel) As System.Boolean
-            Dim result As System.Boolean = False
-            Return result
+            Return False
         End Function
         #End Region
         
@@ -769,8 +768,7 @@ Public NotInheritable Class tbClientMihaLevel
             ''' </summary>
             Private Shared Function _Id_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
                 ' The value is fixed at False, and nothing about the entity is checked.
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             ''' <summary>
@@ -804,8 +802,7 @@ Public NotInheritable Class tbClientMihaLevel
             End Sub
             
             Private Shared Function _Legs_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _Legs_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -837,8 +834,7 @@ Public NotInheritable Class tbClientMihaLevel
             End Sub
             
             Private Shared Function _Glutes_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _Glutes_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -864,8 +860,7 @@ Public NotInheritable Class tbClientMihaLevel
             End Sub
             
             Private Shared Function _LowBack_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _LowBack_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -891,8 +886,7 @@ Public NotInheritable Class tbClientMihaLevel
             End Sub
             
             Private Shared Function _Trapezium_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _Trapezium_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -918,8 +912,7 @@ Public NotInheritable Class tbClientMihaLevel
             End Sub
             
             Private Shared Function _Dorsal_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _Dorsal_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -945,8 +938,7 @@ Public NotInheritable Class tbClientMihaLevel
             End Sub
             
             Private Shared Function _Abdominal_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _Abdominal_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -972,8 +964,7 @@ Public NotInheritable Class tbClientMihaLevel
             End Sub
             
             Private Shared Function _Chest_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _Chest_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -999,8 +990,7 @@ Public NotInheritable Class tbClientMihaLevel
             End Sub
             
             Private Shared Function _Arms_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _Arms_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1026,8 +1016,7 @@ Public NotInheritable Class tbClientMihaLevel
             End Sub
             
             Private Shared Function _Channel9_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _Channel9_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1059,8 +1048,7 @@ Public NotInheritable Class tbClientMihaLevel
             End Sub
             
             Private Shared Function _Channel10_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _Channel10_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1099,8 +1087,7 @@ Public NotInheritable Class tbClientMihaLevel
             ''' what blocks writes.
             ''' </summary>
             Private Shared Function _CreatedBy_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _CreatedBy_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1122,8 +1109,7 @@ Public NotInheritable Class tbClientMihaLevel
             End Sub
             
             Private Shared Function _Created_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _Created_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1148,8 +1134,7 @@ Public NotInheritable Class tbClientMihaLevel
             End Sub
             
             Private Shared Function _ModifiedBy_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _ModifiedBy_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1171,8 +1156,7 @@ Public NotInheritable Class tbClientMihaLevel
             End Sub
             
             Private Shared Function _Modified_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _Modified_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1201,8 +1185,7 @@ Public NotInheritable Class tbClientMihaLevel
             End Sub
             
             Private Shared Function _RowVersion_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             Private Shared Sub _RowVersion_Validate(ByVal e As tbClientMihaLevel, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1240,8 +1223,7 @@ Public NotInheritable Class tbClientMihaLevel
             ''' as this check goes.
             ''' </summary>
             Private Shared Function _tbClientItem_ComputeIsReadOnly(ByVal e As tbClientMihaLevel) As System.Boolean
-                Dim result As System.Boolean = False
-                Return result
+                Return False
             End Function
             
             ''' <summary>

@@ -260,8 +260,7 @@ Public NotInheritable Class tbClientObjective
 		''' told that no tbClientObjective may be saved while it carries validation errors.
 		''' </summary>
 		Private Shared Function __tbClientObjective_AllowSaveWithErrors(ByVal e As LightSwitchApplication.tbClientObjective) As System.Boolean
-			Dim allow As System.Boolean = False
-			Return allow
+			Return False
 		End Function
 		
 		''' <summary>
@@ -503,8 +502,7 @@ Public NotInheritable Class tbClientObjective
 			''' Always False, so this hook never makes Id read-only for any instance.
 			''' </summary>
 			Private Shared Function _Id_ComputeIsReadOnly(ByVal e As LightSwitchApplication.tbClientObjective) As System.Boolean
-				Dim _result_ As System.Boolean = False
-				Return _result_
+				Return False
 			End Function
 			
 			''' <summary>
@@ -549,8 +547,7 @@ Public NotInheritable Class tbClientObjective
 			''' goes.
 			''' </summary>
 			Private Shared Function _Objective_ComputeIsReadOnly(ByVal e As LightSwitchApplication.tbClientObjective) As System.Boolean
-				Dim _result_ As System.Boolean = False
-				Return _result_
+				Return False
 			End Function
 			
 			''' <summary>
@@ -594,8 +591,7 @@ Public NotInheritable Class tbClientObjective
 			''' from this hook. Changing this hook alone would not make the property writable.
 			''' </summary>
 			Private Shared Function _CreatedBy_ComputeIsReadOnly(ByVal e As LightSwitchApplication.tbClientObjective) As System.Boolean
-				Dim _result_ As System.Boolean = False
-				Return _result_
+				Return False
 			End Function
 			
 			Private Shared Sub _CreatedBy_Validate(ByVal e As LightSwitchApplication.tbClientObjective, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -625,8 +621,7 @@ Public NotInheritable Class tbClientObjective
 			''' descriptor has no set callback.
 			''' </summary>
 			Private Shared Function _Created_ComputeIsReadOnly(ByVal e As LightSwitchApplication.tbClientObjective) As System.Boolean
-				Dim _result_ As System.Boolean = False
-				Return _result_
+				Return False
 			End Function
 			
 			Private Shared Sub _Created_Validate(ByVal e As LightSwitchApplication.tbClientObjective, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -650,8 +645,7 @@ Public NotInheritable Class tbClientObjective
 			End Sub
 			
 			Private Shared Function _ModifiedBy_ComputeIsReadOnly(ByVal e As LightSwitchApplication.tbClientObjective) As System.Boolean
-				Dim _result_ As System.Boolean = False
-				Return _result_
+				Return False
 			End Function
 			
 			Private Shared Sub _ModifiedBy_Validate(ByVal e As LightSwitchApplication.tbClientObjective, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -675,8 +669,7 @@ Public NotInheritable Class tbClientObjective
 			End Sub
 			
 			Private Shared Function _Modified_ComputeIsReadOnly(ByVal e As LightSwitchApplication.tbClientObjective) As System.Boolean
-				Dim _result_ As System.Boolean = False
-				Return _result_
+				Return False
 			End Function
 			
 			Private Shared Sub _Modified_Validate(ByVal e As LightSwitchApplication.tbClientObjective, ByVal r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -704,8 +697,7 @@ Public NotInheritable Class tbClientObjective
 			End Sub
 			
 			Private Shared Function _RowVersion_ComputeIsReadOnly(ByVal e As LightSwitchApplication.tbClientObjective) As System.Boolean
-				Dim _result_ As System.Boolean = False
-				Return _result_
+				Return False
 			End Function
 			
 			''' <summary>
@@ -746,8 +738,7 @@ Public NotInheritable Class tbClientObjective
 			''' this hook goes.
 			''' </summary>
 			Private Shared Function _tbClientItem_ComputeIsReadOnly(ByVal e As LightSwitchApplication.tbClientObjective) As System.Boolean
-				Dim _result_ As System.Boolean = False
-				Return _result_
+				Return False
 			End Function
 			
 			''' <summary>

@@ -304,9 +304,7 @@ Public NotInheritable Class tbClientPayment
         ''' </summary>
         Private Shared Function __tbClientPayment_AllowSaveWithErrors(e As tbClientPayment) As Boolean
 
-            Dim __result As Boolean = False
-
-            Return __result
+            Return False
         End Function
 
         ''' <summary>
@@ -586,9 +584,7 @@ Public NotInheritable Class tbClientPayment
                 ' Returns False, as does every ComputeIsReadOnly in this class, including
                 ' those of the four audit properties that have no setter. Nothing here makes a
                 ' property read-only for a particular entity.
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             ''' <summary>
@@ -622,9 +618,7 @@ Public NotInheritable Class tbClientPayment
             End Sub
 
             Private Shared Function _PaymentDate_ComputeIsReadOnly(ByVal e As tbClientPayment) As Boolean
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _PaymentDate_Validate(ByVal e As tbClientPayment, _
@@ -652,9 +646,7 @@ Public NotInheritable Class tbClientPayment
             End Sub
 
             Private Shared Function _PaymentValue_ComputeIsReadOnly(ByVal e As tbClientPayment) As Boolean
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             ''' <summary>
@@ -681,9 +673,7 @@ Public NotInheritable Class tbClientPayment
             End Sub
 
             Private Shared Function _StartBillingDate_ComputeIsReadOnly(ByVal e As tbClientPayment) As Boolean
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _StartBillingDate_Validate(ByVal e As tbClientPayment, _
@@ -709,9 +699,7 @@ Public NotInheritable Class tbClientPayment
             End Sub
 
             Private Shared Function _ExpireDate_ComputeIsReadOnly(ByVal e As tbClientPayment) As Boolean
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _ExpireDate_Validate(ByVal e As tbClientPayment, _
@@ -737,9 +725,7 @@ Public NotInheritable Class tbClientPayment
             End Sub
 
             Private Shared Function _InvoiceNumber_ComputeIsReadOnly(ByVal e As tbClientPayment) As Boolean
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             ''' <summary>
@@ -766,9 +752,7 @@ Public NotInheritable Class tbClientPayment
             End Sub
 
             Private Shared Function _PaymentType_ComputeIsReadOnly(ByVal e As tbClientPayment) As Boolean
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _PaymentType_Validate(ByVal e As tbClientPayment, _
@@ -791,9 +775,7 @@ Public NotInheritable Class tbClientPayment
             End Sub
 
             Private Shared Function _Obs_ComputeIsReadOnly(ByVal e As tbClientPayment) As Boolean
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Obs_Validate(ByVal e As tbClientPayment, _
@@ -816,9 +798,7 @@ Public NotInheritable Class tbClientPayment
             End Sub
 
             Private Shared Function _CreatedBy_ComputeIsReadOnly(ByVal e As tbClientPayment) As Boolean
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _CreatedBy_Validate(ByVal e As tbClientPayment, _
@@ -839,9 +819,7 @@ Public NotInheritable Class tbClientPayment
             End Sub
 
             Private Shared Function _Created_ComputeIsReadOnly(ByVal e As tbClientPayment) As Boolean
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Created_Validate(ByVal e As tbClientPayment, _
@@ -862,9 +840,7 @@ Public NotInheritable Class tbClientPayment
             End Sub
 
             Private Shared Function _ModifiedBy_ComputeIsReadOnly(ByVal e As tbClientPayment) As Boolean
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _ModifiedBy_Validate(ByVal e As tbClientPayment, _
@@ -885,9 +861,7 @@ Public NotInheritable Class tbClientPayment
             End Sub
 
             Private Shared Function _Modified_ComputeIsReadOnly(ByVal e As tbClientPayment) As Boolean
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Modified_Validate(ByVal e As tbClientPayment, _
@@ -908,9 +882,7 @@ Public NotInheritable Class tbClientPayment
             End Sub
 
             Private Shared Function _RowVersion_ComputeIsReadOnly(ByVal e As tbClientPayment) As Boolean
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _RowVersion_Validate(ByVal e As tbClientPayment, _
@@ -933,9 +905,7 @@ Public NotInheritable Class tbClientPayment
             End Sub
 
             Private Shared Function _tbClientItem_ComputeIsReadOnly(ByVal e As tbClientPayment) As Boolean
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _tbClientItem_Validate(ByVal e As tbClientPayment, _
@@ -978,9 +948,7 @@ Public NotInheritable Class tbClientPayment
             End Sub
 
             Private Shared Function _tbSaleService_ComputeIsReadOnly(ByVal e As tbClientPayment) As Boolean
-                Dim result As Boolean = False
-
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _tbSaleService_Validate(ByVal e As tbClientPayment, _

@@ -417,8 +417,7 @@ Public NotInheritable Class tbFitnessEvaluation
         End Sub
 
         Private Shared Function __tbFitnessEvaluation_AllowSaveWithErrors(ByVal e As Global.LightSwitchApplication.tbFitnessEvaluation) As Boolean
-            Dim result As Boolean = False
-            Return result
+            Return False
         End Function
 
 #End Region
@@ -669,8 +668,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _Id_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Id_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -692,8 +690,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _EvaluationDate_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _EvaluationDate_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -715,8 +712,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _Chest_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Chest_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -738,8 +734,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _Waist_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Waist_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -761,8 +756,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _Abdomen_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Abdomen_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -784,8 +778,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _Hip_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Hip_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -807,8 +800,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _RightArmRelaxed_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _RightArmRelaxed_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -830,8 +822,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _RightArmContracted_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _RightArmContracted_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -853,8 +844,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _LeftArmRelaxed_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _LeftArmRelaxed_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -876,8 +866,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _LeftArmContracted_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _LeftArmContracted_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -899,8 +888,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _RightThighRelaxed_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _RightThighRelaxed_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -922,8 +910,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _RightThighContracted_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _RightThighContracted_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -945,8 +932,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _LeftThighRelaxed_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _LeftThighRelaxed_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -968,8 +954,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _LeftThighContracted_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _LeftThighContracted_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -991,8 +976,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _Weight_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Weight_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1014,8 +998,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _FatMassWeight_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _FatMassWeight_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1037,8 +1020,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _FatMassPercentage_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _FatMassPercentage_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1060,8 +1042,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _LeanMuscleMassWeight_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _LeanMuscleMassWeight_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1083,8 +1064,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _LeanMuscleMassPercentage_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _LeanMuscleMassPercentage_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1106,8 +1086,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _CreatedBy_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _CreatedBy_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1125,8 +1104,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _Created_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Created_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1144,8 +1122,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _ModifiedBy_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _ModifiedBy_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1163,8 +1140,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _Modified_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Modified_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1182,8 +1158,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _RowVersion_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _RowVersion_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -1205,8 +1180,7 @@ Public NotInheritable Class tbFitnessEvaluation
             End Sub
 
             Private Shared Function _tbClientItem_ComputeIsReadOnly(ByVal e As tbFitnessEvaluation) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _tbClientItem_Validate(ByVal e As tbFitnessEvaluation, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)

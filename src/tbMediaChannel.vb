@@ -260,8 +260,7 @@ Public NotInheritable Class tbMediaChannel
         ''' save with validation errors.
         ''' </summary>
         Private Shared Function __tbMediaChannel_AllowSaveWithErrors(ByVal e As tbMediaChannel) As Boolean
-            Dim __result = False
-            Return __result
+            Return False
         End Function
 
         Public Sub New()
@@ -458,8 +457,7 @@ Public NotInheritable Class tbMediaChannel
             ''' result is used for every property of this type.
             ''' </summary>
             Private Shared Function _Id_ComputeIsReadOnly(ByVal e As tbMediaChannel) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             ''' <summary>
@@ -471,8 +469,7 @@ Public NotInheritable Class tbMediaChannel
 
             Private Shared Function _Id_GetImplementationValue(ByVal d As tbMediaChannel.DetailsClass) As Integer
                 ' The value comes straight from the implementation entity, with no conversion.
-                Dim __result = d.ImplementationEntity.Id
-                Return __result
+                Return d.ImplementationEntity.Id
             End Function
 
             Private Shared Sub _Id_SetImplementationValue(ByVal d As tbMediaChannel.DetailsClass, ByVal v As Integer)
@@ -489,8 +486,7 @@ Public NotInheritable Class tbMediaChannel
             End Sub
 
             Private Shared Function _MediaChannel_ComputeIsReadOnly(ByVal e As tbMediaChannel) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             ''' <summary>
@@ -500,8 +496,7 @@ Public NotInheritable Class tbMediaChannel
             End Sub
 
             Private Shared Function _MediaChannel_GetImplementationValue(ByVal d As tbMediaChannel.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.MediaChannel
-                Return __result
+                Return d.ImplementationEntity.MediaChannel
             End Function
 
             Private Shared Sub _MediaChannel_SetImplementationValue(ByVal d As tbMediaChannel.DetailsClass, ByVal v As String)
@@ -518,8 +513,7 @@ Public NotInheritable Class tbMediaChannel
             End Sub
 
             Private Shared Function _CreatedBy_ComputeIsReadOnly(ByVal e As tbMediaChannel) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _CreatedBy_Validate(ByVal e As tbMediaChannel, ByVal r As EntityValidationResultsBuilder)
@@ -528,8 +522,7 @@ Public NotInheritable Class tbMediaChannel
             Private Shared Function _CreatedBy_GetImplementationValue(ByVal d As tbMediaChannel.DetailsClass) As String
                 ' There is only a getter for CreatedBy. The entry was registered with Nothing
                 ' in the setter slot.
-                Dim __result = d.ImplementationEntity.CreatedBy
-                Return __result
+                Return d.ImplementationEntity.CreatedBy
             End Function
 
             Private Shared Sub _CreatedBy_OnValueChanged(ByVal e As tbMediaChannel)
@@ -540,16 +533,14 @@ Public NotInheritable Class tbMediaChannel
             End Sub
 
             Private Shared Function _Created_ComputeIsReadOnly(ByVal e As tbMediaChannel) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Created_Validate(ByVal e As tbMediaChannel, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Created_GetImplementationValue(ByVal d As tbMediaChannel.DetailsClass) As Nullable(Of DateTimeOffset)
-                Dim __result = d.ImplementationEntity.Created
-                Return __result
+                Return d.ImplementationEntity.Created
             End Function
 
             Private Shared Sub _Created_OnValueChanged(ByVal e As tbMediaChannel)
@@ -560,16 +551,14 @@ Public NotInheritable Class tbMediaChannel
             End Sub
 
             Private Shared Function _ModifiedBy_ComputeIsReadOnly(ByVal e As tbMediaChannel) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _ModifiedBy_Validate(ByVal e As tbMediaChannel, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _ModifiedBy_GetImplementationValue(ByVal d As tbMediaChannel.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.ModifiedBy
-                Return __result
+                Return d.ImplementationEntity.ModifiedBy
             End Function
 
             Private Shared Sub _ModifiedBy_OnValueChanged(ByVal e As tbMediaChannel)
@@ -580,16 +569,14 @@ Public NotInheritable Class tbMediaChannel
             End Sub
 
             Private Shared Function _Modified_ComputeIsReadOnly(ByVal e As tbMediaChannel) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Modified_Validate(ByVal e As tbMediaChannel, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Modified_GetImplementationValue(ByVal d As tbMediaChannel.DetailsClass) As Nullable(Of DateTimeOffset)
-                Dim __result = d.ImplementationEntity.Modified
-                Return __result
+                Return d.ImplementationEntity.Modified
             End Function
 
             Private Shared Sub _Modified_OnValueChanged(ByVal e As tbMediaChannel)
@@ -600,16 +587,14 @@ Public NotInheritable Class tbMediaChannel
             End Sub
 
             Private Shared Function _RowVersion_ComputeIsReadOnly(ByVal e As tbMediaChannel) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _RowVersion_Validate(ByVal e As tbMediaChannel, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _RowVersion_GetImplementationValue(ByVal d As tbMediaChannel.DetailsClass) As Byte()
-                Dim __result = d.ImplementationEntity.RowVersion
-                Return __result
+                Return d.ImplementationEntity.RowVersion
             End Function
 
             Private Shared Sub _RowVersion_SetImplementationValue(ByVal d As tbMediaChannel.DetailsClass, ByVal v As Byte())
@@ -628,15 +613,13 @@ Public NotInheritable Class tbMediaChannel
                 ' This passes the shared tbClient entry together with this instance's
                 ' collection data. The framework can then match referenced client items to
                 ' this channel.
-                Dim __result = d.GetReferencedEntities(Of tbClientItem, tbClientItem.DetailsClass)(tbClient, d._tbClient)
-                Return __result
+                Return d.GetReferencedEntities(Of tbClientItem, tbClientItem.DetailsClass)(tbClient, d._tbClient)
             End Function
 
             Private Shared Function _tbClient_GetEntityCollection(ByVal d As tbMediaChannel.DetailsClass) As IEnumerable
                 ' This returns the implementation's collection untyped. IImplementation
                 ' declares tbClient only as IEnumerable.
-                Dim __result = d.ImplementationEntity.tbClient
-                Return __result
+                Return d.ImplementationEntity.tbClient
             End Function
 
         End Class

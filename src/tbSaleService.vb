@@ -280,8 +280,7 @@ Public NotInheritable Class tbSaleService
         End Sub
 
         Private Shared Function __tbSaleService_AllowSaveWithErrors(ByVal e As tbSaleService) As Boolean
-            Dim __result = False
-            Return __result
+            Return False
         End Function
 
         Public Sub New()
@@ -475,16 +474,14 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _Id_ComputeIsReadOnly(ByVal e As tbSaleService) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Id_Validate(ByVal e As tbSaleService, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Id_GetImplementationValue(ByVal d As tbSaleService.DetailsClass) As Integer
-                Dim __result = d.ImplementationEntity.Id
-                Return __result
+                Return d.ImplementationEntity.Id
             End Function
 
             Private Shared Sub _Id_SetImplementationValue(ByVal d As tbSaleService.DetailsClass, ByVal v As Integer)
@@ -499,16 +496,14 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _Name_ComputeIsReadOnly(ByVal e As tbSaleService) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Name_Validate(ByVal e As tbSaleService, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Name_GetImplementationValue(ByVal d As tbSaleService.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.Name
-                Return __result
+                Return d.ImplementationEntity.Name
             End Function
 
             Private Shared Sub _Name_SetImplementationValue(ByVal d As tbSaleService.DetailsClass, ByVal v As String)
@@ -523,16 +518,14 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _Type_ComputeIsReadOnly(ByVal e As tbSaleService) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Type_Validate(ByVal e As tbSaleService, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Type_GetImplementationValue(ByVal d As tbSaleService.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.Type
-                Return __result
+                Return d.ImplementationEntity.Type
             End Function
 
             Private Shared Sub _Type_SetImplementationValue(ByVal d As tbSaleService.DetailsClass, ByVal v As String)
@@ -547,16 +540,14 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _Cost_ComputeIsReadOnly(ByVal e As tbSaleService) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Cost_Validate(ByVal e As tbSaleService, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Cost_GetImplementationValue(ByVal d As tbSaleService.DetailsClass) As Nullable(Of Decimal)
-                Dim __result = d.ImplementationEntity.Cost
-                Return __result
+                Return d.ImplementationEntity.Cost
             End Function
 
             Private Shared Sub _Cost_SetImplementationValue(ByVal d As tbSaleService.DetailsClass, ByVal v As Nullable(Of Decimal))
@@ -571,16 +562,14 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _PVP_ComputeIsReadOnly(ByVal e As tbSaleService) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _PVP_Validate(ByVal e As tbSaleService, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _PVP_GetImplementationValue(ByVal d As tbSaleService.DetailsClass) As Decimal
-                Dim __result = d.ImplementationEntity.PVP
-                Return __result
+                Return d.ImplementationEntity.PVP
             End Function
 
             Private Shared Sub _PVP_SetImplementationValue(ByVal d As tbSaleService.DetailsClass, ByVal v As Decimal)
@@ -595,16 +584,14 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _ValidationPeriod_ComputeIsReadOnly(ByVal e As tbSaleService) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _ValidationPeriod_Validate(ByVal e As tbSaleService, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _ValidationPeriod_GetImplementationValue(ByVal d As tbSaleService.DetailsClass) As Short
-                Dim __result = d.ImplementationEntity.ValidationPeriod
-                Return __result
+                Return d.ImplementationEntity.ValidationPeriod
             End Function
 
             Private Shared Sub _ValidationPeriod_SetImplementationValue(ByVal d As tbSaleService.DetailsClass, ByVal v As Short)
@@ -619,16 +606,14 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _SessionsNumber_ComputeIsReadOnly(ByVal e As tbSaleService) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _SessionsNumber_Validate(ByVal e As tbSaleService, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _SessionsNumber_GetImplementationValue(ByVal d As tbSaleService.DetailsClass) As Decimal
-                Dim __result = d.ImplementationEntity.SessionsNumber
-                Return __result
+                Return d.ImplementationEntity.SessionsNumber
             End Function
 
             Private Shared Sub _SessionsNumber_SetImplementationValue(ByVal d As tbSaleService.DetailsClass, ByVal v As Decimal)
@@ -643,16 +628,14 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _IsActive_ComputeIsReadOnly(ByVal e As tbSaleService) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _IsActive_Validate(ByVal e As tbSaleService, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _IsActive_GetImplementationValue(ByVal d As tbSaleService.DetailsClass) As Boolean
-                Dim __result = d.ImplementationEntity.IsActive
-                Return __result
+                Return d.ImplementationEntity.IsActive
             End Function
 
             Private Shared Sub _IsActive_SetImplementationValue(ByVal d As tbSaleService.DetailsClass, ByVal v As Boolean)
@@ -667,16 +650,14 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _Obs_ComputeIsReadOnly(ByVal e As tbSaleService) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Obs_Validate(ByVal e As tbSaleService, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Obs_GetImplementationValue(ByVal d As tbSaleService.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.Obs
-                Return __result
+                Return d.ImplementationEntity.Obs
             End Function
 
             Private Shared Sub _Obs_SetImplementationValue(ByVal d As tbSaleService.DetailsClass, ByVal v As String)
@@ -691,16 +672,14 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _CreatedBy_ComputeIsReadOnly(ByVal e As tbSaleService) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _CreatedBy_Validate(ByVal e As tbSaleService, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _CreatedBy_GetImplementationValue(ByVal d As tbSaleService.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.CreatedBy
-                Return __result
+                Return d.ImplementationEntity.CreatedBy
             End Function
 
             Private Shared Sub _CreatedBy_OnValueChanged(ByVal e As tbSaleService)
@@ -711,16 +690,14 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _Created_ComputeIsReadOnly(ByVal e As tbSaleService) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Created_Validate(ByVal e As tbSaleService, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Created_GetImplementationValue(ByVal d As tbSaleService.DetailsClass) As Nullable(Of DateTimeOffset)
-                Dim __result = d.ImplementationEntity.Created
-                Return __result
+                Return d.ImplementationEntity.Created
             End Function
 
             Private Shared Sub _Created_OnValueChanged(ByVal e As tbSaleService)
@@ -731,16 +708,14 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _ModifiedBy_ComputeIsReadOnly(ByVal e As tbSaleService) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _ModifiedBy_Validate(ByVal e As tbSaleService, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _ModifiedBy_GetImplementationValue(ByVal d As tbSaleService.DetailsClass) As String
-                Dim __result = d.ImplementationEntity.ModifiedBy
-                Return __result
+                Return d.ImplementationEntity.ModifiedBy
             End Function
 
             Private Shared Sub _ModifiedBy_OnValueChanged(ByVal e As tbSaleService)
@@ -751,16 +726,14 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _Modified_ComputeIsReadOnly(ByVal e As tbSaleService) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _Modified_Validate(ByVal e As tbSaleService, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _Modified_GetImplementationValue(ByVal d As tbSaleService.DetailsClass) As Nullable(Of DateTimeOffset)
-                Dim __result = d.ImplementationEntity.Modified
-                Return __result
+                Return d.ImplementationEntity.Modified
             End Function
 
             Private Shared Sub _Modified_OnValueChanged(ByVal e As tbSaleService)
@@ -771,16 +744,14 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _RowVersion_ComputeIsReadOnly(ByVal e As tbSaleService) As Boolean
-                Dim __result = False
-                Return __result
+                Return False
             End Function
 
             Private Shared Sub _RowVersion_Validate(ByVal e As tbSaleService, ByVal r As EntityValidationResultsBuilder)
             End Sub
 
             Private Shared Function _RowVersion_GetImplementationValue(ByVal d As tbSaleService.DetailsClass) As Byte()
-                Dim __result = d.ImplementationEntity.RowVersion
-                Return __result
+                Return d.ImplementationEntity.RowVersion
             End Function
 
             Private Shared Sub _RowVersion_SetImplementationValue(ByVal d As tbSaleService.DetailsClass, ByVal v As Byte())
@@ -795,13 +766,11 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _tbClientPayments_GetReferencedEntities(ByVal d As tbSaleService.DetailsClass) As IEnumerable(Of tbClientPayment)
-                Dim __result = d.GetReferencedEntities(Of tbClientPayment, tbClientPayment.DetailsClass)(tbClientPayments, d._tbClientPayments)
-                Return __result
+                Return d.GetReferencedEntities(Of tbClientPayment, tbClientPayment.DetailsClass)(tbClientPayments, d._tbClientPayments)
             End Function
 
             Private Shared Function _tbClientPayments_GetEntityCollection(ByVal d As tbSaleService.DetailsClass) As IEnumerable
-                Dim __result = d.ImplementationEntity.tbClientPayments
-                Return __result
+                Return d.ImplementationEntity.tbClientPayments
             End Function
 
             Private Shared Sub _tbClient_Stub(ByVal c As DetailsCallback(Of tbSaleService.DetailsClass, EntityCollectionProperty(Of tbSaleService, tbSaleService.DetailsClass, tbClientItem).Data), ByVal d As tbSaleService.DetailsClass, ByVal sf As Object)
@@ -809,13 +778,11 @@ Public NotInheritable Class tbSaleService
             End Sub
 
             Private Shared Function _tbClient_GetReferencedEntities(ByVal d As tbSaleService.DetailsClass) As IEnumerable(Of tbClientItem)
-                Dim __result = d.GetReferencedEntities(Of tbClientItem, tbClientItem.DetailsClass)(tbClient, d._tbClient)
-                Return __result
+                Return d.GetReferencedEntities(Of tbClientItem, tbClientItem.DetailsClass)(tbClient, d._tbClient)
             End Function
 
             Private Shared Function _tbClient_GetEntityCollection(ByVal d As tbSaleService.DetailsClass) As IEnumerable
-                Dim __result = d.ImplementationEntity.tbClient
-                Return __result
+                Return d.ImplementationEntity.tbClient
             End Function
 
         End Class
