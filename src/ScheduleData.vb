@@ -30,8 +30,8 @@ Public Class ScheduleData
         ' When Id is Nothing the lifted comparison yields Nothing, which the Where clause treats
         ' as no match, so the function falls through and returns Nothing.
         For Each schedule In (
-            From schedules In Me.Schedules
-            Where schedules.Id = Id)
+            From row In Me.Schedules
+            Where row.Id = Id)
 
             ' Returning inside the loop stops enumeration after the first match, and For Each
             ' disposes the enumerator on that early exit.
@@ -53,8 +53,8 @@ Public Class ScheduleData
     Public Function Schedules_SingleOrDefault(ByVal Id As Global.System.Nullable(Of Integer)) As Schedule1
 
         For Each schedule In (
-            From schedules In Me.Schedules
-            Where schedules.Id = Id)
+            From row In Me.Schedules
+            Where row.Id = Id)
             Return schedule
         Next
 

@@ -360,10 +360,10 @@ Public NotInheritable Class tbClientItem
             ' DirectCast throws InvalidCastException if Application.Current is some other type, so
             ' this property works only where that ServerApplication of this Application is
             ' current. The factory is fetched anew on every read.
-            Dim persons As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
             ' Passes the stored CreatedBy string as it is. What comes back for Nothing or an
             ' unknown name is decided by ResolvePerson, not here.
-            Return persons.ResolvePerson(Me.CreatedBy)
+            Return factory.ResolvePerson(Me.CreatedBy)
         End Get
     End Property
 
@@ -396,9 +396,9 @@ Public NotInheritable Class tbClientItem
         Get
             ' Same cast as CreatedByInfo. It throws InvalidCastException when the current
             ' application is not this server application type.
-            Dim persons As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
             ' Resolves the stored ModifiedBy string as it is, with no check here for Nothing.
-            Return persons.ResolvePerson(Me.ModifiedBy)
+            Return factory.ResolvePerson(Me.ModifiedBy)
         End Get
     End Property
 

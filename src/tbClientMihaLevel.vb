@@ -244,10 +244,10 @@ Public NotInheritable Class tbClientMihaLevel
             ' CType throws InvalidCastException on any other type, so this property works only
             ' where the current application is that server class. The factory is looked up
             ' again on every read and is never cached.
-            Dim _PersonInfoFactory As Microsoft.LightSwitch.Server.IPersonInfoFactory = CType(LightSwitchApplication.Application.Current, Microsoft.LightSwitch.Framework.Server.ServerApplication(Of LightSwitchApplication.Application, LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            Dim factory As Microsoft.LightSwitch.Server.IPersonInfoFactory = CType(LightSwitchApplication.Application.Current, Microsoft.LightSwitch.Framework.Server.ServerApplication(Of LightSwitchApplication.Application, LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
             ' The person is resolved from the stored CreatedBy name on every read. If
             ' CreatedBy changes, the next read gives the new person.
-            Return _PersonInfoFactory.ResolvePerson(Me.CreatedBy)
+            Return factory.ResolvePerson(Me.CreatedBy)
         End Get
     End Property
     
@@ -279,10 +279,10 @@ Public NotInheritable Class tbClientMihaLevel
         Get
             ' This needs the same server application cast as CreatedByInfo, and it also looks
             ' the factory up again on each read.
-            Dim _PersonInfoFactory As Microsoft.LightSwitch.Server.IPersonInfoFactory = CType(LightSwitchApplication.Application.Current, Microsoft.LightSwitch.Framework.Server.ServerApplication(Of LightSwitchApplication.Application, LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            Dim factory As Microsoft.LightSwitch.Server.IPersonInfoFactory = CType(LightSwitchApplication.Application.Current, Microsoft.LightSwitch.Framework.Server.ServerApplication(Of LightSwitchApplication.Application, LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
             ' ModifiedBy is resolved on every read, so the result follows the current stored
             ' name, not the name at load time.
-            Return _PersonInfoFactory.ResolvePerson(Me.ModifiedBy)
+            Return factory.ResolvePerson(Me.ModifiedBy)
         End Get
     End Property
     

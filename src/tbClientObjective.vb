@@ -115,11 +115,11 @@ Public NotInheritable Class tbClientObjective
 			' DirectCast throws InvalidCastException if the current application is not the
 			' server application type named here. This property only works where
 			' Application.Current is that server type.
-			Dim service As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+			Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
 			' The person is resolved again on every read. Nothing is cached, so repeated reads
 			' repeat the lookup, and the result follows whatever CreatedBy holds at that
 			' moment.
-			Return service.ResolvePerson(Me.CreatedBy)
+			Return factory.ResolvePerson(Me.CreatedBy)
 		End Get
 	End Property
 	
@@ -152,10 +152,10 @@ Public NotInheritable Class tbClientObjective
 	''' </summary>
 	Public ReadOnly Property ModifiedByInfo() As Global.Microsoft.LightSwitch.Framework.Server.PersonInfo
 		Get
-			Dim service As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+			Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
 			' Same pattern as CreatedByInfo. The lookup runs on each read using the current
 			' ModifiedBy value, and nothing is cached.
-			Return service.ResolvePerson(Me.ModifiedBy)
+			Return factory.ResolvePerson(Me.ModifiedBy)
 		End Get
 	End Property
 	
@@ -238,7 +238,7 @@ Public NotInheritable Class tbClientObjective
 			' to be created when this class is first touched, so every property descriptor
 			' exists before any entity is built. The local value is not used after this line;
 			' the read alone does the work.
-			Dim _entry_ As Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of LightSwitchApplication.tbClientObjective, LightSwitchApplication.tbClientObjective.DetailsClass, Global.System.Int32).Entry = Global.LightSwitchApplication.tbClientObjective.DetailsClass.PropertySetProperties.Id
+			Dim idEntry As Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of LightSwitchApplication.tbClientObjective, LightSwitchApplication.tbClientObjective.DetailsClass, Global.System.Int32).Entry = Global.LightSwitchApplication.tbClientObjective.DetailsClass.PropertySetProperties.Id
 		End Sub
 		
 		Private Shared Function __tbClientObjective_CreateNew(ByVal es As Global.Microsoft.LightSwitch.Framework.EntitySet(Of LightSwitchApplication.tbClientObjective)) As LightSwitchApplication.tbClientObjective

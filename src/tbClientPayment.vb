@@ -283,7 +283,7 @@ Public NotInheritable Class tbClientPayment
             ' are created inside this shared constructor, after the type entry above. Without
             ' this line that initialization waits until something else first touches
             ' PropertySetProperties.
-            Dim prop As EntityStorageProperty(Of tbClientPayment, DetailsClass, Integer).Entry = PropertySetProperties.Id
+            Dim idEntry As EntityStorageProperty(Of tbClientPayment, DetailsClass, Integer).Entry = PropertySetProperties.Id
         End Sub
 
         Private Shared Function __tbClientPayment_CreateNew(es As Global.Microsoft.LightSwitch.Framework.EntitySet(Of tbClientPayment)) As tbClientPayment

@@ -406,7 +406,7 @@ Public NotInheritable Class tbFitnessEvaluation
 
         Shared Sub New()
             Global.LightSwitchApplication.tbFitnessEvaluation.DetailsClass.__tbFitnessEvaluationEntry = New Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Global.LightSwitchApplication.tbFitnessEvaluation, Global.LightSwitchApplication.tbFitnessEvaluation.DetailsClass).Entry(AddressOf Global.LightSwitchApplication.tbFitnessEvaluation.DetailsClass.__tbFitnessEvaluation_CreateNew, AddressOf Global.LightSwitchApplication.tbFitnessEvaluation.DetailsClass.__tbFitnessEvaluation_Created, AddressOf Global.LightSwitchApplication.tbFitnessEvaluation.DetailsClass.__tbFitnessEvaluation_AllowSaveWithErrors)
-            Dim storageProperty_Id As Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of Global.LightSwitchApplication.tbFitnessEvaluation, Global.LightSwitchApplication.tbFitnessEvaluation.DetailsClass, Integer).Entry = Global.LightSwitchApplication.tbFitnessEvaluation.DetailsClass.PropertySetProperties.Id
+            Dim idEntry As Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of Global.LightSwitchApplication.tbFitnessEvaluation, Global.LightSwitchApplication.tbFitnessEvaluation.DetailsClass, Integer).Entry = Global.LightSwitchApplication.tbFitnessEvaluation.DetailsClass.PropertySetProperties.Id
         End Sub
 
         Private Shared Function __tbFitnessEvaluation_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of Global.LightSwitchApplication.tbFitnessEvaluation)) As Global.LightSwitchApplication.tbFitnessEvaluation

@@ -59,12 +59,12 @@ Namespace Implementation
         ''' Instantiates the ObjectContext for this data source.
         ''' </summary>
         Protected Overrides Function CreateObjectContext() As ApplicationData
-            Dim providerAssemblyName As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().Name
+            Dim assemblyName As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().Name
             ' Create an ObjectContext for this Data Service
             Return New ApplicationData(MyBase.GetEntityConnectionString(
             "_IntrinsicData",
-            "res://" & providerAssemblyName & "/ApplicationData.csdl|res://" & providerAssemblyName &
-            "/ApplicationData.ssdl|res://" & providerAssemblyName & "/ApplicationData.msl",
+            "res://" & assemblyName & "/ApplicationData.csdl|res://" & assemblyName &
+            "/ApplicationData.ssdl|res://" & assemblyName & "/ApplicationData.msl",
             "System.Data.SqlClient", True))
 
         End Function
