@@ -357,10 +357,8 @@ Public NotInheritable Class tbClientItem
     ''' </summary>
     Public ReadOnly Property CreatedByInfo As Global.Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
-            ' DirectCast throws InvalidCastException if Application.Current is some other type, so
-            ' this property works only where that ServerApplication of this Application is
-            ' current. The factory is fetched anew on every read.
-            Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            ' The factory is fetched anew on every read.
+            Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             ' Passes the stored CreatedBy string as it is. What comes back for Nothing or an
             ' unknown name is decided by ResolvePerson, not here.
             Return factory.ResolvePerson(Me.CreatedBy)
@@ -394,9 +392,7 @@ Public NotInheritable Class tbClientItem
     ''' </summary>
     Public ReadOnly Property ModifiedByInfo As Global.Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
-            ' Same cast as CreatedByInfo. It throws InvalidCastException when the current
-            ' application is not this server application type.
-            Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             ' Resolves the stored ModifiedBy string as it is, with no check here for Nothing.
             Return factory.ResolvePerson(Me.ModifiedBy)
         End Get

@@ -240,11 +240,8 @@ Public NotInheritable Class tbClientMihaLevel
     '''<Summary>Information about the user name that created entity</Summary>
     Public ReadOnly Property CreatedByInfo() As Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
-            ' The cast requires the current application to be the server application type.
-            ' CType throws InvalidCastException on any other type, so this property works only
-            ' where the current application is that server class. The factory is looked up
-            ' again on every read and is never cached.
-            Dim factory As Microsoft.LightSwitch.Server.IPersonInfoFactory = CType(LightSwitchApplication.Application.Current, Microsoft.LightSwitch.Framework.Server.ServerApplication(Of LightSwitchApplication.Application, LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            ' The factory is looked up again on every read and is never cached.
+            Dim factory As Microsoft.LightSwitch.Server.IPersonInfoFactory = LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             ' The person is resolved from the stored CreatedBy name on every read. If
             ' CreatedBy changes, the next read gives the new person.
             Return factory.ResolvePerson(Me.CreatedBy)
@@ -277,9 +274,8 @@ Public NotInheritable Class tbClientMihaLevel
     '''<Summary>Information about the user name that modified entity</Summary>
     Public ReadOnly Property ModifiedByInfo() As Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
-            ' This needs the same server application cast as CreatedByInfo, and it also looks
-            ' the factory up again on each read.
-            Dim factory As Microsoft.LightSwitch.Server.IPersonInfoFactory = CType(LightSwitchApplication.Application.Current, Microsoft.LightSwitch.Framework.Server.ServerApplication(Of LightSwitchApplication.Application, LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            ' Like CreatedByInfo, this looks the factory up again on each read.
+            Dim factory As Microsoft.LightSwitch.Server.IPersonInfoFactory = LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             ' ModifiedBy is resolved on every read, so the result follows the current stored
             ' name, not the name at load time.
             Return factory.ResolvePerson(Me.ModifiedBy)

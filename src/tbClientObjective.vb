@@ -112,10 +112,7 @@ Public NotInheritable Class tbClientObjective
 	''' </summary>
 	Public ReadOnly Property CreatedByInfo() As Global.Microsoft.LightSwitch.Framework.Server.PersonInfo
 		Get
-			' DirectCast throws InvalidCastException if the current application is not the
-			' server application type named here. This property only works where
-			' Application.Current is that server type.
-			Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+			Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
 			' The person is resolved again on every read. Nothing is cached, so repeated reads
 			' repeat the lookup, and the result follows whatever CreatedBy holds at that
 			' moment.
@@ -152,7 +149,7 @@ Public NotInheritable Class tbClientObjective
 	''' </summary>
 	Public ReadOnly Property ModifiedByInfo() As Global.Microsoft.LightSwitch.Framework.Server.PersonInfo
 		Get
-			Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+			Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
 			' Same pattern as CreatedByInfo. The lookup runs on each read using the current
 			' ModifiedBy value, and nothing is cached.
 			Return factory.ResolvePerson(Me.ModifiedBy)

@@ -145,11 +145,9 @@ Public NotInheritable Class tbClientPayment
 
     Public ReadOnly Property CreatedByInfo As Global.Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
-            ' DirectCast throws InvalidCastException when Application.Current is not this
-            ' server application type, so CreatedByInfo can only be read where that holds.
             ' Each read repeats the factory lookup and the ResolvePerson call; nothing is
             ' cached here.
-            Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             Return factory.ResolvePerson(Me.CreatedBy)
         End Get
     End Property
@@ -173,8 +171,8 @@ Public NotInheritable Class tbClientPayment
 
     Public ReadOnly Property ModifiedByInfo As Global.Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
-            ' Same server cast and uncached lookup as CreatedByInfo, applied to ModifiedBy.
-            Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            ' Same uncached lookup as CreatedByInfo, applied to ModifiedBy.
+            Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             Return factory.ResolvePerson(Me.ModifiedBy)
         End Get
     End Property

@@ -276,7 +276,7 @@ Public NotInheritable Class tbFitnessEvaluation
     ''' <summary>Gets CreatedByInfo</summary>
     Public ReadOnly Property CreatedByInfo() As Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
-            Dim factory As Microsoft.LightSwitch.Server.IPersonInfoFactory = CType(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            Dim factory As Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             Return factory.ResolvePerson(Me.CreatedBy)
         End Get
     End Property
@@ -302,7 +302,7 @@ Public NotInheritable Class tbFitnessEvaluation
     ''' <summary>Gets ModifiedByInfo</summary>
     Public ReadOnly Property ModifiedByInfo() As Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
-            Dim factory As Microsoft.LightSwitch.Server.IPersonInfoFactory = CType(Global.LightSwitchApplication.Application.Current, Global.Microsoft.LightSwitch.Framework.Server.ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            Dim factory As Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             Return factory.ResolvePerson(Me.ModifiedBy)
         End Get
     End Property

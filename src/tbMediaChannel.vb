@@ -100,10 +100,8 @@ Public NotInheritable Class tbMediaChannel
     Public ReadOnly Property CreatedByInfo() As PersonInfo
         Get
             ' Nothing is cached. Each read fetches the factory and resolves CreatedBy again,
-            ' so a caller reading this in a loop repeats the lookup every time. DirectCast
-            ' throws InvalidCastException if Application.Current is not this application's
-            ' ServerApplication type.
-            Dim factory As IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            ' so a caller reading this in a loop repeats the lookup every time.
+            Dim factory As IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             Return factory.ResolvePerson(CreatedBy)
         End Get
     End Property
@@ -134,7 +132,7 @@ Public NotInheritable Class tbMediaChannel
     Public ReadOnly Property ModifiedByInfo() As PersonInfo
         Get
             ' Same uncached lookup as CreatedByInfo, resolved from ModifiedBy on every read.
-            Dim factory As IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            Dim factory As IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             Return factory.ResolvePerson(ModifiedBy)
         End Get
     End Property

@@ -139,7 +139,7 @@ Public NotInheritable Class tbSaleService
 
     Public ReadOnly Property CreatedByInfo() As PersonInfo
         Get
-            Dim factory As IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            Dim factory As IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             Return factory.ResolvePerson(CreatedBy)
         End Get
     End Property
@@ -160,7 +160,7 @@ Public NotInheritable Class tbSaleService
 
     Public ReadOnly Property ModifiedByInfo() As PersonInfo
         Get
-            Dim factory As IPersonInfoFactory = DirectCast(Global.LightSwitchApplication.Application.Current, ServerApplication(Of Global.LightSwitchApplication.Application, Global.LightSwitchApplication.Application.DetailsClass)).GetPersonInfoFactory()
+            Dim factory As IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             Return factory.ResolvePerson(ModifiedBy)
         End Get
     End Property
