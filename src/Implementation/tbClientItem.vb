@@ -42,7 +42,7 @@ Namespace Implementation
         Private _TaxNumber As String
         Private _ExperienceDate As System.DateTime
         ''' <summary>
-        ''' Stored as a string, not a Boolean. The shown code places no rule on its contents.
+        ''' Stored as a string, not a Boolean. This class places no rule on its contents.
         ''' </summary>
         Private _HasSubscribed As String
         ''' <summary>
