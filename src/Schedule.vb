@@ -119,8 +119,7 @@ Public NotInheritable Class Schedule
 
     Public ReadOnly Property CreatedByInfo() As PersonInfo
         Get
-            Dim factory As IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
-            Return factory.ResolvePerson(CreatedBy)
+            Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(CreatedBy)
         End Get
     End Property
 
@@ -140,8 +139,7 @@ Public NotInheritable Class Schedule
 
     Public ReadOnly Property ModifiedByInfo() As PersonInfo
         Get
-            Dim factory As IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
-            Return factory.ResolvePerson(ModifiedBy)
+            Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(ModifiedBy)
         End Get
     End Property
 

@@ -116,8 +116,7 @@ Public NotInheritable Class Schedule1
 
     Public ReadOnly Property CreatedByInfo() As PersonInfo
         Get
-            Dim factory As IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
-            Return factory.ResolvePerson(CreatedBy)
+            Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(CreatedBy)
         End Get
     End Property
 
@@ -137,8 +136,7 @@ Public NotInheritable Class Schedule1
 
     Public ReadOnly Property ModifiedByInfo() As PersonInfo
         Get
-            Dim factory As IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
-            Return factory.ResolvePerson(ModifiedBy)
+            Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(ModifiedBy)
         End Get
     End Property
 

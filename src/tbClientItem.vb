@@ -358,10 +358,9 @@ Public NotInheritable Class tbClientItem
     Public ReadOnly Property CreatedByInfo As Global.Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
             ' The factory is fetched anew on every read.
-            Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             ' Passes the stored CreatedBy string as it is. What comes back for Nothing or an
             ' unknown name is decided by ResolvePerson, not here.
-            Return factory.ResolvePerson(Me.CreatedBy)
+            Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(Me.CreatedBy)
         End Get
     End Property
 
@@ -392,9 +391,8 @@ Public NotInheritable Class tbClientItem
     ''' </summary>
     Public ReadOnly Property ModifiedByInfo As Global.Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
-            Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             ' Resolves the stored ModifiedBy string as it is, with no check here for Nothing.
-            Return factory.ResolvePerson(Me.ModifiedBy)
+            Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(Me.ModifiedBy)
         End Get
     End Property
 

@@ -241,10 +241,9 @@ Public NotInheritable Class tbClientMihaLevel
     Public ReadOnly Property CreatedByInfo() As Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
             ' The factory is looked up again on every read and is never cached.
-            Dim factory As Microsoft.LightSwitch.Server.IPersonInfoFactory = LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             ' The person is resolved from the stored CreatedBy name on every read. If
             ' CreatedBy changes, the next read gives the new person.
-            Return factory.ResolvePerson(Me.CreatedBy)
+            Return LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(Me.CreatedBy)
         End Get
     End Property
     
@@ -275,10 +274,9 @@ Public NotInheritable Class tbClientMihaLevel
     Public ReadOnly Property ModifiedByInfo() As Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
             ' Like CreatedByInfo, this looks the factory up again on each read.
-            Dim factory As Microsoft.LightSwitch.Server.IPersonInfoFactory = LightSwitchApplication.Application.Current.GetPersonInfoFactory()
             ' ModifiedBy is resolved on every read, so the result follows the current stored
             ' name, not the name at load time.
-            Return factory.ResolvePerson(Me.ModifiedBy)
+            Return LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(Me.ModifiedBy)
         End Get
     End Property
     

@@ -112,11 +112,10 @@ Public NotInheritable Class tbClientObjective
 	''' </summary>
 	Public ReadOnly Property CreatedByInfo() As Global.Microsoft.LightSwitch.Framework.Server.PersonInfo
 		Get
-			Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
 			' The person is resolved again on every read. Nothing is cached, so repeated reads
 			' repeat the lookup, and the result follows whatever CreatedBy holds at that
 			' moment.
-			Return factory.ResolvePerson(Me.CreatedBy)
+			Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(Me.CreatedBy)
 		End Get
 	End Property
 	
@@ -149,10 +148,9 @@ Public NotInheritable Class tbClientObjective
 	''' </summary>
 	Public ReadOnly Property ModifiedByInfo() As Global.Microsoft.LightSwitch.Framework.Server.PersonInfo
 		Get
-			Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
 			' Same pattern as CreatedByInfo. The lookup runs on each read using the current
 			' ModifiedBy value, and nothing is cached.
-			Return factory.ResolvePerson(Me.ModifiedBy)
+			Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(Me.ModifiedBy)
 		End Get
 	End Property
 	

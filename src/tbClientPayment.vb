@@ -147,8 +147,7 @@ Public NotInheritable Class tbClientPayment
         Get
             ' Each read repeats the factory lookup and the ResolvePerson call; nothing is
             ' cached here.
-            Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
-            Return factory.ResolvePerson(Me.CreatedBy)
+            Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(Me.CreatedBy)
         End Get
     End Property
 
@@ -172,8 +171,7 @@ Public NotInheritable Class tbClientPayment
     Public ReadOnly Property ModifiedByInfo As Global.Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
             ' Same uncached lookup as CreatedByInfo, applied to ModifiedBy.
-            Dim factory As Global.Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
-            Return factory.ResolvePerson(Me.ModifiedBy)
+            Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(Me.ModifiedBy)
         End Get
     End Property
 

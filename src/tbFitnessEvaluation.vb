@@ -276,8 +276,7 @@ Public NotInheritable Class tbFitnessEvaluation
     ''' <summary>Gets CreatedByInfo</summary>
     Public ReadOnly Property CreatedByInfo() As Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
-            Dim factory As Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
-            Return factory.ResolvePerson(Me.CreatedBy)
+            Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(Me.CreatedBy)
         End Get
     End Property
 
@@ -302,8 +301,7 @@ Public NotInheritable Class tbFitnessEvaluation
     ''' <summary>Gets ModifiedByInfo</summary>
     Public ReadOnly Property ModifiedByInfo() As Microsoft.LightSwitch.Framework.Server.PersonInfo
         Get
-            Dim factory As Microsoft.LightSwitch.Server.IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
-            Return factory.ResolvePerson(Me.ModifiedBy)
+            Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(Me.ModifiedBy)
         End Get
     End Property
 

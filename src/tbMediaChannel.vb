@@ -101,8 +101,7 @@ Public NotInheritable Class tbMediaChannel
         Get
             ' Nothing is cached. Each read fetches the factory and resolves CreatedBy again,
             ' so a caller reading this in a loop repeats the lookup every time.
-            Dim factory As IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
-            Return factory.ResolvePerson(CreatedBy)
+            Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(CreatedBy)
         End Get
     End Property
 
@@ -132,8 +131,7 @@ Public NotInheritable Class tbMediaChannel
     Public ReadOnly Property ModifiedByInfo() As PersonInfo
         Get
             ' Same uncached lookup as CreatedByInfo, resolved from ModifiedBy on every read.
-            Dim factory As IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
-            Return factory.ResolvePerson(ModifiedBy)
+            Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(ModifiedBy)
         End Get
     End Property
 

@@ -139,8 +139,7 @@ Public NotInheritable Class tbSaleService
 
     Public ReadOnly Property CreatedByInfo() As PersonInfo
         Get
-            Dim factory As IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
-            Return factory.ResolvePerson(CreatedBy)
+            Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(CreatedBy)
         End Get
     End Property
 
@@ -160,8 +159,7 @@ Public NotInheritable Class tbSaleService
 
     Public ReadOnly Property ModifiedByInfo() As PersonInfo
         Get
-            Dim factory As IPersonInfoFactory = Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory()
-            Return factory.ResolvePerson(ModifiedBy)
+            Return Global.LightSwitchApplication.Application.Current.GetPersonInfoFactory().ResolvePerson(ModifiedBy)
         End Get
     End Property
 

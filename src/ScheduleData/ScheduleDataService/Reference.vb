@@ -137,8 +137,7 @@ Namespace Global.ScheduleData.ScheduleDataService
             
             <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Services.Design", "1.0.0")>  _
             Private Shared Function LoadModelFromString() As Global.Microsoft.Data.Edm.IEdmModel
-                Dim edmxToParse As String = GeneratedEdmModel.GetConcatenatedEdmxString
-                Dim reader As Global.System.Xml.XmlReader = GeneratedEdmModel.CreateXmlReader(edmxToParse)
+                Dim reader As Global.System.Xml.XmlReader = GeneratedEdmModel.CreateXmlReader(GeneratedEdmModel.GetConcatenatedEdmxString)
                 Try
                     Return Global.Microsoft.Data.Edm.Csdl.EdmxReader.Parse(reader)
                 Finally
